@@ -13,7 +13,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.RetailPOS.frmVATCalc
+            Me.MainForm = Global.RetailPOS.frmMainMenu
         End Sub
     End Class
 End Namespace

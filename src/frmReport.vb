@@ -1,0 +1,3 @@
+' Shows a report (the report classes) in its viewer.
+Public Class frmReport
+End Class
