@@ -24,6 +24,10 @@ Public Class frmMainMenu
         pnlScreens.Enabled = True
     End Sub
 
+    Private Sub btnDashboard_Click(sender As Object, e As EventArgs) Handles btnDashboard.Click
+        frmDashboard.Show()
+    End Sub
+
     Private Sub btnVATCalc_Click(sender As Object, e As EventArgs) Handles btnVATCalc.Click
         frmVATCalc.Show()
         frmVATCalc.Reset()
