@@ -3,12 +3,12 @@ Imports System.IO
 
 ' Starts the SQL Server stand-in in-process on a free port with a fresh database, and points the program at it.
 Public Module Db
-    Private Server As SqlServer.TdsServer
+    Private Server As TdsServer
 
     Public Sub Fresh()
         If Server IsNot Nothing Then Server.Stop()
         Dim file As String = Path.Combine(Path.GetTempPath(), "retailpos-test-" & Guid.NewGuid().ToString("N") & ".db")
-        Server = New SqlServer.TdsServer(0, file, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RetailPOS_DB.sql"))
+        Server = New TdsServer(0, file, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RetailPOS_DB.sql"))
         Server.Start()
         Dim c As String = "Data Source=127.0.0.1," & Server.Port & ";Initial Catalog=RetailPOS_DB;User ID=sa;Password=test"
         RetailPOS.ConnectionString.cs = c
