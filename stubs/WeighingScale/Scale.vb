@@ -2,7 +2,8 @@
 ' through com2. It sits on the device end of a pseudo-terminal pair whose other end the program
 ' opens as its port. Commands end in CR or LF: "S01" (enable) gets no answer, "S11" (weight
 ' request) is answered "S11 nnnn" with the weight in grams; a scanned barcode goes out as
-' "S08<barcode>". Replies end in CR, as the device's do.
+' "S08<barcode>". Replies end in CR LF, a terminator the device can be set to (Mono's RichTextBox,
+' where the program gathers the replies, does not split lines at a lone CR).
 
 Public Class Scale
 
@@ -49,7 +50,7 @@ Public Class Scale
 
     Private Sub Send(text As String)
         SyncLock Me
-            Dim bytes = Encoding.ASCII.GetBytes(text & vbCr)
+            Dim bytes = Encoding.ASCII.GetBytes(text & vbCrLf)
             output.Write(bytes, 0, bytes.Length)
             output.Flush()
         End SyncLock
