@@ -1,0 +1,103 @@
+Imports System.Data.SqlClient
+''' <summary>
+''' POS billing screen: the sale lines (same grid layout as frmQuotation's), their totals and the
+''' invoice printing that its dialogs (frmEnterRate, frmSetItemDiscount, frmSetSN,
+''' frmCustomDialogX/X1/X3) call.
+''' </summary>
+Public Class frmPOS
+
+    Private Sub frmPOS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            con = New SqlConnection(cs)
+            con.Open()
+            cmd = New SqlCommand("SELECT NP from Company", con)
+            txtNp.Text = Val(cmd.ExecuteScalar() & "")
+            cmd = New SqlCommand("SELECT RTRIM(SalesTax) from Setting", con)
+            txtTaxType.Text = cmd.ExecuteScalar() & ""
+            cmd = New SqlCommand("SELECT RTRIM(CCD) from POSPrinterSetting where TillID=@d1", con)
+            cmd.Parameters.AddWithValue("@d1", System.Net.Dns.GetHostName)
+            txtColoredCustomerDisplay.Text = cmd.ExecuteScalar() & ""
+            con.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Sub GetUserType()
+        Try
+            con = New SqlConnection(cs)
+            con.Open()
+            cmd = New SqlCommand("select RTRIM(UserType) from Registration where UserID=@d1", con)
+            cmd.Parameters.AddWithValue("@d1", lblUID.Text)
+            rdr = cmd.ExecuteReader
+            If rdr.Read Then
+                txtUserType.Text = rdr.GetValue(0)
+            End If
+            con.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Public Sub Clear()
+        txtBarcode.Text = ""
+        num1 = 0.0
+        num2 = 0.0
+        num3 = 0.0
+        num4 = 0.0
+        num5 = 0.0
+        txtBarcode.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Reprices every line as frmQuotation prices a changed line: amount = qty x rate, less the
+    ''' line discount; VAT carved out of (Inclusive) or added to (otherwise) the discounted amount.
+    ''' </summary>
+    Public Sub Compute()
+        For Each row As DataGridViewRow In DataGridView1.Rows
+            Dim Amt As Double = Math.Round(Val(row.Cells("Qty").Value) * Val(row.Cells("SalesRate").Value), 2)
+            Dim disamt As Double = Amt - Val(row.Cells("Discount").Value)
+            Dim t As Double
+            If txtTaxType.Text = "Inclusive" Then
+                row.Cells("VATAmt").Value = (disamt - (disamt / ((1 + Val(row.Cells("VATPer").Value) / 100)))).ToString("F")
+                t = Amt - Val(row.Cells("Discount").Value)
+            Else
+                row.Cells("VATAmt").Value = (Val(row.Cells("VATPer").Value) * disamt / 100).ToString("F")
+                t = (Amt + Val(row.Cells("VATAmt").Value)) - Val(row.Cells("Discount").Value)
+            End If
+            row.Cells("TotalAmount").Value = Math.Round(t, 2)
+            row.Cells("clMargin").Value = Math.Round(((Val(row.Cells("SalesRate").Value) - Val(row.Cells("PurchaseRate").Value)) * Val(row.Cells("Qty").Value)) - Val(row.Cells("Discount").Value), 2)
+        Next
+    End Sub
+
+    Public Function GrandTotal() As Double
+        Dim value1 As Double = 0
+        For Each row As DataGridViewRow In DataGridView1.Rows
+            value1 += Val(row.Cells(13).Value) 'TotalAmount
+        Next
+        Return value1
+    End Function
+
+    Public Sub Calc()
+        Try
+            Dim z As Double
+            z = GrandTotal() - Val(txtEBDiscountAmount.Text) + Val(txtRoundOff.Text)
+            z = Math.Round(z, 2)
+            lblGrandTotal.Text = z.ToString("F")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Public Sub Print80mm(invoiceNo As String)
+    End Sub
+
+    Public Sub Print58mm(invoiceNo As String)
+    End Sub
+
+    Public Sub PrintA4(invoiceNo As String)
+    End Sub
+
+    Public Sub PrintA5(invoiceNo As String)
+    End Sub
+End Class
