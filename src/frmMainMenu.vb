@@ -28,6 +28,11 @@ Public Class frmMainMenu
         frmDashboard.Show()
     End Sub
 
+    Private Sub btnPOSRecord_Click(sender As Object, e As EventArgs) Handles btnPOSRecord.Click
+        frmPOSRecord.Reset()
+        frmPOSRecord.Show()
+    End Sub
+
     Private Sub btnVATCalc_Click(sender As Object, e As EventArgs) Handles btnVATCalc.Click
         frmVATCalc.Show()
         frmVATCalc.Reset()

@@ -89,15 +89,48 @@ Public Class frmPOS
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The invoice with that number (its lines with their products, its payments, the company) in
+    ''' the given report, printed on this till's printer.
+    ''' </summary>
+    Sub PrintInvoice(report As CrystalDecisions.CrystalReports.Engine.ReportDocument, invoiceNo As String)
+        Try
+            Cursor = Cursors.WaitCursor
+            con = New SqlConnection(cs)
+            cmd = New SqlCommand("SELECT InvoiceInfo.Inv_ID, InvoiceNo, InvoiceDate, CurrencyCode, DiscPer, DiscAmt, GrandTotal, TaxType, Cash, Change, CName, CCN, BillNote, RoundOff, Invoice_Product.Barcode, Invoice_Product.SalesRate, Invoice_Product.DiscountPer, Invoice_Product.Discount, Invoice_Product.VATPer, Invoice_Product.VAT, Invoice_Product.Qty, Invoice_Product.TotalAmount, Invoice_Product.SN, Product.ProductCode, Product.ProductName FROM InvoiceInfo INNER JOIN Invoice_Product ON InvoiceInfo.Inv_ID = Invoice_Product.InvoiceID INNER JOIN Product ON Invoice_Product.ProductID = Product.PID where InvoiceNo=@d1", con)
+            cmd.Parameters.AddWithValue("@d1", invoiceNo)
+            cmd2 = New SqlCommand("SELECT PaymentMode, Amount FROM InvoiceInfo INNER JOIN Invoice_Payment ON InvoiceInfo.Inv_ID = Invoice_Payment.InvoiceID where InvoiceNo=@d1", con)
+            cmd2.Parameters.AddWithValue("@d1", invoiceNo)
+            ds = New DataSet()
+            adp = New SqlDataAdapter(cmd)
+            adp.Fill(ds, "InvoiceInfo")
+            adp2 = New SqlDataAdapter(cmd2)
+            adp2.Fill(ds, "Invoice_Payment")
+            adp = New SqlDataAdapter(New SqlCommand("SELECT * from Company", con))
+            adp.Fill(ds, "Company")
+            report.SetDataSource(ds)
+            GetPrinterName(System.Net.Dns.GetHostName, report)
+            report.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Cursor = Cursors.Default
+        End Try
+    End Sub
+
     Public Sub Print80mm(invoiceNo As String)
+        PrintInvoice(New rptInvoice80mm(), invoiceNo)
     End Sub
 
     Public Sub Print58mm(invoiceNo As String)
+        PrintInvoice(New rptInvoice58mm(), invoiceNo)
     End Sub
 
     Public Sub PrintA4(invoiceNo As String)
+        PrintInvoice(New rptInvoiceA4(), invoiceNo)
     End Sub
 
     Public Sub PrintA5(invoiceNo As String)
+        PrintInvoice(New rptInvoiceA5(), invoiceNo)
     End Sub
 End Class
