@@ -28,4 +28,13 @@ Public Class frmMainMenu
         frmVATCalc.Show()
         frmVATCalc.Reset()
     End Sub
+
+    Private Sub btnAccountingReport_Click(sender As Object, e As EventArgs) Handles btnAccountingReport.Click
+        frmAccountingReport.Show()
+    End Sub
+
+    Private Sub btnUserRights_Click(sender As Object, e As EventArgs) Handles btnUserRights.Click
+        frmUserRights.Show()
+        frmUserRights.Reset()
+    End Sub
 End Class
