@@ -28,4 +28,10 @@ Public Class frmMainMenu
         frmVATCalc.Show()
         frmVATCalc.Reset()
     End Sub
+
+    Private Sub btnPOSReport_Click(sender As Object, e As EventArgs) Handles btnPOSReport.Click
+        frmPOSReport.lblUserID.Text = lblUser.Text
+        frmPOSReport.Reset()
+        frmPOSReport.Show()
+    End Sub
 End Class

@@ -1681,11 +1681,11 @@ Public Class frmPOSReport
             report.SetParameterValue("V1", V1)
             report.SetParameterValue("R1", R1)
             ' This viewer gets the whole-day range. Its email box is cleared before showing.
-            frmPOSReport_CRViewer.dtpDateFrom.Value = dtpDateFrom.Value
-            frmPOSReport_CRViewer.dtpDateTo.Value = dtpDateTo.Value
-            frmPOSReport_CRViewer.txtEmailID.Text = ""
-            frmPOSReport_CRViewer.CrystalReportViewer1.ReportSource = report
-            frmPOSReport_CRViewer.ShowDialog()
+            frmPOSReport_CRViewerX2.dtpDateFrom.Value = dtpDateFrom.Value
+            frmPOSReport_CRViewerX2.dtpDateTo.Value = dtpDateTo.Value
+            frmPOSReport_CRViewerX2.txtEmailID.Text = ""
+            frmPOSReport_CRViewerX2.CrystalReportViewer1.ReportSource = report
+            frmPOSReport_CRViewerX2.ShowDialog()
             report.Close()
             report.Dispose()
         Catch ex As Exception

@@ -1,0 +1,32 @@
+''' <summary>
+''' POS summary with sold items for whole days, with six subreports.
+''' </summary>
+Public Class rptRPOS
+  Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+  Public Overrides Property ResourceName() As String
+    Get
+      Return "rptRPOS.rpt"
+    End Get
+    Set(ByVal value As String)
+      ' Do nothing
+    End Set
+  End Property
+
+  Public Overrides Property NewGenerator() As Boolean
+    Get
+      Return True
+    End Get
+    Set(ByVal Value As Boolean)
+
+    End Set
+  End Property
+  Public Overrides Property FullResourceName() As String
+    Get
+      Return "RetailPOS.rptRPOS.rpt"
+    End Get
+    Set(ByVal value As String)
+      ' Do nothing
+    End Set
+  End Property
+End Class
