@@ -25,24 +25,32 @@ Public Class POSReportTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        frmPOSReport.Close()
-        frmMainMenu.Close()
+        Forms.frmPOSReport.Close()
+        Forms.frmMainMenu.Close()
+        ' The modal screens are only hidden when closed; setting a default instance to Nothing disposes it.
+        Forms.frmReport = Nothing
+        Forms.frmPOSReport_CRViewerX1 = Nothing
+        Forms.frmPOSReport_CRViewerX2 = Nothing
+        Forms.frmBestSellingItems_Chart = Nothing
+        Forms.frmPOSRecord2 = Nothing
+        Forms.frmProductsLedger = Nothing
+        Forms.frmCustomDialog15 = Nothing
     End Sub
 
     Private Sub SignInAndOpen(user As String, password As String)
-        frmMainMenu.Show()
-        frmMainMenu.txtUserID.Text = user
-        frmMainMenu.txtPassword.Text = password
-        frmMainMenu.btnSignIn.PerformClick()
-        frmMainMenu.btnPOSReport.PerformClick()
+        Forms.frmMainMenu.Show()
+        Forms.frmMainMenu.txtUserID.Text = user
+        Forms.frmMainMenu.txtPassword.Text = password
+        Forms.frmMainMenu.btnSignIn.PerformClick()
+        Forms.frmMainMenu.btnPOSReport.PerformClick()
     End Sub
 
-    ' Clicks the button; when the modal T opens, reads what it shows, runs act on it, and closes it.
+    ' Clicks the button; when the modal T opens, runs act on it, reads what it shows, and closes it.
     Private Function Shown(Of T As Form)(button As Button, read As Func(Of T, Object), Optional act As Action(Of T) = Nothing) As String
         Dim text As String = Nothing
         Dialogs.Handle(Of T)(Sub(f) f.BeginInvoke(Sub()
-                                                      text = read(f).ToString()
                                                       If act IsNot Nothing Then act(f)
+                                                      text = read(f).ToString()
                                                       f.Close()
                                                   End Sub))
         button.PerformClick()
@@ -56,7 +64,7 @@ Public Class POSReportTests
     <Fact>
     Public Sub InvoiceListReportHasTheRangesInvoicesAndDates()
         SignInAndOpen("admin", "admin")
-        Dim text = Report(frmPOSReport.btnViewReport2)
+        Dim text = Report(Forms.frmPOSReport.btnViewReport2)
         Assert.StartsWith("rptSales" & vbCrLf & "p1 = " & Day & " 00:00:00" & vbCrLf & "p2 = " & Day & " 00:00:00", text)
         Assert.Contains(vbTab & "INV-1" & vbTab & Day & " 10:00:00" & vbTab & "100", text)
         Assert.Contains(vbTab & "INV-2" & vbTab & Day & " 14:00:00" & vbTab & "60", text)
@@ -66,7 +74,7 @@ Public Class POSReportTests
     <Fact>
     Public Sub SummaryWithoutItemsShowsInViewerX1WithCashNetOfChange()
         SignInAndOpen("admin", "admin")
-        Dim text = Shown(Of frmPOSReport_CRViewerX1)(frmPOSReport.btnViewReportX1, Function(f) f.CrystalReportViewer1.ReportSource)
+        Dim text = Shown(Of frmPOSReport_CRViewerX1)(Forms.frmPOSReport.btnViewReportX1, Function(f) f.CrystalReportViewer1.ReportSource)
         Assert.StartsWith("rptRPOSX1", text)
         Assert.Contains("p7 = 20" & vbCrLf & "p9 = 5" & vbCrLf & "C1 = 100", text)
         Assert.Contains("Subreport5", text)
@@ -76,9 +84,9 @@ Public Class POSReportTests
     <Fact>
     Public Sub SummaryByExactTimesShowsInViewerX2()
         SignInAndOpen("admin", "admin")
-        frmPOSReport.DateTimePicker2.Value = Today.AddHours(9)
-        frmPOSReport.DateTimePicker1.Value = Today.AddHours(11)
-        Dim text = Shown(Of frmPOSReport_CRViewerX2)(frmPOSReport.btnViewReport1, Function(f) f.CrystalReportViewer1.ReportSource)
+        Forms.frmPOSReport.DateTimePicker2.Value = Today.AddHours(9)
+        Forms.frmPOSReport.DateTimePicker1.Value = Today.AddHours(11)
+        Dim text = Shown(Of frmPOSReport_CRViewerX2)(Forms.frmPOSReport.btnViewReport1, Function(f) f.CrystalReportViewer1.ReportSource)
         Assert.StartsWith("rptRPOSX3" & vbCrLf & "p1 = " & Day & " 09:00:00" & vbCrLf & "p2 = " & Day & " 11:00:00", text)
         Assert.Contains("Cola" & vbTab & "2" & vbTab & "100", text)
         Assert.Contains("Subreport6", text)
@@ -86,9 +94,17 @@ Public Class POSReportTests
     End Sub
 
     <Fact>
+    Public Sub SummaryWithSoldItemsShowsInViewerX2ForWholeDays()
+        SignInAndOpen("admin", "admin")
+        Dim text = Shown(Of frmPOSReport_CRViewerX2)(Forms.frmPOSReport.Button2, Function(f) f.CrystalReportViewer1.ReportSource)
+        Assert.StartsWith("rptRPOS" & vbCrLf & "p1 = " & Day & " 00:00:00", text)
+        Assert.Contains("Cola" & vbTab & "3" & vbTab & "160", text)
+    End Sub
+
+    <Fact>
     Public Sub ProductSalesSummaryGroupsByRateWithInvoiceDiscount()
         SignInAndOpen("admin", "admin")
-        Dim text = Report(frmPOSReport.btnViewReport3)
+        Dim text = Report(Forms.frmPOSReport.btnViewReport3)
         Assert.StartsWith("rptSales1", text)
         Assert.Contains("X1 = 5", text)
         Assert.Contains("Drinks" & vbTab & "Cola" & vbTab & "111" & vbTab & "1" & vbTab & "2", text)
@@ -98,13 +114,13 @@ Public Class POSReportTests
     <Fact>
     Public Sub PaymentModeLedgersListOnlyTheirModeAndCashAddsChange()
         SignInAndOpen("admin", "admin")
-        Dim card = Report(frmPOSReport.btnCCSL)
+        Dim card = Report(Forms.frmPOSReport.btnCCSL)
         Assert.StartsWith("rptSalesByPaymentMode" & vbCrLf, card)
         Assert.Contains("p3 = Credit Card Sales Ledger", card)
         Assert.Contains("INV-2", card)
         Assert.DoesNotContain("INV-1", card)
 
-        Dim cash = Report(frmPOSReport.btnCSL)
+        Dim cash = Report(Forms.frmPOSReport.btnCSL)
         Assert.StartsWith("rptSalesByPaymentModeByCash", cash)
         Assert.Contains("p3 = Cash Sales Ledger" & vbCrLf & "p4 = 20", cash)
         Assert.Contains("INV-1", cash)
@@ -114,7 +130,7 @@ Public Class POSReportTests
     <Fact>
     Public Sub SalesHistoryHasADayLineForSalesAndOneForPurchases()
         SignInAndOpen("admin", "admin")
-        Dim text = Report(frmPOSReport.btnSalesHistory)
+        Dim text = Report(Forms.frmPOSReport.btnSalesHistory)
         Assert.StartsWith("rptSalesHistory", text)
         Dim lines = text.Split({vbCrLf}, StringSplitOptions.None).Where(Function(l) l.StartsWith(Day)).ToList()
         Assert.Equal(2, lines.Count)
@@ -125,7 +141,7 @@ Public Class POSReportTests
     <Fact>
     Public Sub BestSellingItemsChartHasAPointPerProduct()
         SignInAndOpen("admin", "admin")
-        Dim points = Shown(Of frmBestSellingItems_Chart)(frmPOSReport.btnBestSellingItems,
+        Dim points = Shown(Of frmBestSellingItems_Chart)(Forms.frmPOSReport.btnBestSellingItems,
             Function(f) String.Join(";", f.Chart1.Series("Items").Points.Select(Function(p) p.AxisLabel & "=" & p.YValues(0))))
         Assert.Equal("Cola=3", points)
     End Sub
@@ -133,12 +149,12 @@ Public Class POSReportTests
     <Fact>
     Public Sub LedgersListSoldItemsAndProductQuantitiesInAndOut()
         SignInAndOpen("admin", "admin")
-        Dim sold = Shown(Of frmPOSRecord2)(frmPOSReport.btnSalesItemLedger,
+        Dim sold = Shown(Of frmPOSRecord2)(Forms.frmPOSReport.btnSalesItemLedger,
             Function(f) String.Join(";", f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & "," & r.Cells(2).Value & "," & r.Cells(5).Value)),
             Sub(f) f.btnGetData.PerformClick())
         Assert.Equal("INV-1,Cola,2;INV-2,Cola,1", sold)
 
-        Dim stock = Shown(Of frmProductsLedger)(frmPOSReport.btnProductLedger,
+        Dim stock = Shown(Of frmProductsLedger)(Forms.frmPOSReport.btnProductLedger,
             Function(f) String.Join(";", f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value & "," & Val(r.Cells(2).Value) & "," & Val(r.Cells(3).Value))),
             Sub(f) f.btnGetData.PerformClick())
         Assert.Equal("Cola,10,3", stock)
@@ -190,13 +206,14 @@ Public Class POSReportTests
                                                  noAccount = True
                                                  f.Close()
                                              End Sub)
-        Shown(Of frmPOSReport_CRViewerX1)(frmPOSReport.btnViewReportX1, Function(f) f.Text, send)
+        Shown(Of frmPOSReport_CRViewerX1)(Forms.frmPOSReport.btnViewReportX1, Function(f) f.Text, send)
         Assert.True(noAccount)
 
-        Directory.CreateDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PDF Reports"))
+        ' The folder the viewer exports to, beside the program (its installation holds it).
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(frmReport).Assembly.Location), "PDF Reports"))
         Dim received As New Text.StringBuilder()
         Db.Exec("insert into EmailSetting (Username, Password, SMTPAddress, Port, IsDefault, IsActive) values ('shop@example.com', @p0, '127.0.0.1', @p1, 'Yes', 'Yes')", Encrypt("secret"), StartSmtp(received))
-        Shown(Of frmPOSReport_CRViewerX1)(frmPOSReport.btnViewReportX1, Function(f) f.Text, send)
+        Shown(Of frmPOSReport_CRViewerX1)(Forms.frmPOSReport.btnViewReportX1, Function(f) f.Text, send)
         Assert.Equal("Successfully sent", Dialogs.LastMessage())
         Dim mail = received.ToString()
         Assert.Contains("boss@example.com", mail)
@@ -210,7 +227,7 @@ Public Class POSReportTests
         If IO.File.Exists(file) Then IO.File.Delete(file)
         Db.Exec("insert into PosPrinterSetting (PrinterName, IsEnabled, TillID) values ('Till Printer', 'Yes', @p0)", Dns.GetHostName())
         SignInAndOpen("admin", "admin")
-        Shown(Of frmPOSReport_CRViewerX1)(frmPOSReport.btnViewReportX1, Function(f) f.Text, Sub(f) f.btnPrint.PerformClick())
+        Shown(Of frmPOSReport_CRViewerX1)(Forms.frmPOSReport.btnViewReportX1, Function(f) f.Text, Sub(f) f.btnPrint.PerformClick())
         Dim printed = IO.File.ReadAllText(file)
         Assert.StartsWith("rptRPOSX2", printed)
         Assert.Contains("C1 = 100", printed)
@@ -219,13 +236,13 @@ Public Class POSReportTests
     <Fact>
     Public Sub RangeWithoutInvoicesSaysNoRecordFound()
         SignInAndOpen("admin", "admin")
-        frmPOSReport.btnDCSL.PerformClick()
+        Forms.frmPOSReport.btnDCSL.PerformClick()
         Assert.Equal("Sorry...No record found", Dialogs.LastMessage())
-        frmPOSReport.dtpDateFrom.Value = Today.AddDays(-10)
-        frmPOSReport.dtpDateTo.Value = Today.AddDays(-10)
-        frmPOSReport.btnViewReport2.PerformClick()
+        Forms.frmPOSReport.dtpDateFrom.Value = Today.AddDays(-10)
+        Forms.frmPOSReport.dtpDateTo.Value = Today.AddDays(-10)
+        Forms.frmPOSReport.btnViewReport2.PerformClick()
         Assert.Equal("Sorry...No record found", Dialogs.LastMessage())
-        frmPOSReport.btnViewReportX1.PerformClick()
+        Forms.frmPOSReport.btnViewReportX1.PerformClick()
         Assert.Equal("Sorry..No record found between selected dates", Dialogs.LastMessage())
         Assert.Equal(3, Dialogs.Messages.Count)
     End Sub
@@ -235,11 +252,11 @@ Public Class POSReportTests
         Db.Exec("insert into Registration (UserID, UserType, Password) values ('clerk', 'User', @p0)", Encrypt("clerk"))
         Db.Exec("insert into UserRights (ModuleName, UR_View, UserID) values ('POS Report 1', 1, 'clerk')")
         SignInAndOpen("clerk", "clerk")
-        Assert.Equal("clerk", frmPOSReport.lblUserID.Text)
-        Assert.False(frmPOSReport.btnViewReport2.Enabled)
-        Assert.False(frmPOSReport.btnViewReportX1.Enabled)
-        Assert.False(frmPOSReport.btnSalesHistory.Enabled)
-        Assert.False(frmPOSReport.btnProductLedger.Enabled)
-        Assert.True(frmPOSReport.btnViewReport1.Enabled)
+        Assert.Equal("clerk", Forms.frmPOSReport.lblUserID.Text)
+        Assert.False(Forms.frmPOSReport.btnViewReport2.Enabled)
+        Assert.False(Forms.frmPOSReport.btnViewReportX1.Enabled)
+        Assert.False(Forms.frmPOSReport.btnSalesHistory.Enabled)
+        Assert.False(Forms.frmPOSReport.btnProductLedger.Enabled)
+        Assert.True(Forms.frmPOSReport.btnViewReport1.Enabled)
     End Sub
 End Class
