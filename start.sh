@@ -12,4 +12,5 @@ server=$!
 trap 'kill $server 2>/dev/null' EXIT
 sleep 2
 cd src/bin/Debug/net48
+mkdir -p "PDF Reports"
 MONO_IOMAP=all mono RetailPOS.exe
