@@ -41,4 +41,10 @@ Public Class frmMainMenu
         frmUserRights.Show()
         frmUserRights.Reset()
     End Sub
+
+    Private Sub btnPOSReport_Click(sender As Object, e As EventArgs) Handles btnPOSReport.Click
+        frmPOSReport.lblUserID.Text = lblUser.Text
+        frmPOSReport.Reset()
+        frmPOSReport.Show()
+    End Sub
 End Class
