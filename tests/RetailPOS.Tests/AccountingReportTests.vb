@@ -5,10 +5,10 @@ Public Class AccountingReportTests
 
     ' Signs in as admin on frmMainMenu and clicks one of its screen buttons.
     Private Sub OpenFromMenu(ByVal button As Button)
-        frmMainMenu.Show()
-        frmMainMenu.txtUserID.Text = "admin"
-        frmMainMenu.txtPassword.Text = "admin"
-        frmMainMenu.btnSignIn.PerformClick()
+        Forms.frmMainMenu.Show()
+        Forms.frmMainMenu.txtUserID.Text = "admin"
+        Forms.frmMainMenu.txtPassword.Text = "admin"
+        Forms.frmMainMenu.btnSignIn.PerformClick()
         button.PerformClick()
     End Sub
 
@@ -32,15 +32,15 @@ Public Class AccountingReportTests
         Db.Exec("insert into LedgerBook(Date,PartyID,Debit,Credit) values (@p0,'S1',3000,5000),(@p0,'CC1',4000,1500)", d1)
         Db.Exec("insert into Payroll(ID,PaymentDate,NetPay) values (1,@p0,700)", d1)
         Db.Exec("insert into Payroll_MB(ID,PaymentDate,NetPay) values (1,@p0,300)", d2)
-        OpenFromMenu(frmMainMenu.btnAccountingReport)
-        frmAccountingReport.dtpDateFrom.Value = New DateTime(2024, 3, 1)
-        frmAccountingReport.dtpDateTo.Value = New DateTime(2024, 3, 31)
+        OpenFromMenu(Forms.frmMainMenu.btnAccountingReport)
+        Forms.frmAccountingReport.dtpDateFrom.Value = New DateTime(2024, 3, 1)
+        Forms.frmAccountingReport.dtpDateTo.Value = New DateTime(2024, 3, 31)
     End Sub
 
     Private Sub CloseAll()
-        frmAccountingReport.Close()
-        frmMainMenu.Close()
-        frmMainMenu.Dispose()
+        Forms.frmAccountingReport.Close()
+        Forms.frmMainMenu.Close()
+        Forms.frmMainMenu.Dispose()
     End Sub
 
     Private Function C(ByVal ParamArray values As Double()) As String()
@@ -58,10 +58,10 @@ Public Class AccountingReportTests
                                               points = f.Chart1.Series("Transactions").Points.Select(Function(p) p.YValues(0)).ToArray()
                                               f.Close()
                                           End Sub)
-        frmAccountingReport.btnDashboard1.PerformClick()
+        Forms.frmAccountingReport.btnDashboard1.PerformClick()
         Assert.Equal(C(1000, 1500, 200, 60, 90, 40, 80, 30, 20, 70), labels)
         Assert.Equal({1000.0, 1500, 200, 60, 90, 40, 80, 30, 20, 70}, points)
-        frmDashboard1.Dispose()
+        Forms.frmDashboard1.Dispose()
         CloseAll()
     End Sub
 
@@ -77,11 +77,11 @@ Public Class AccountingReportTests
                                               Next
                                               f.Close()
                                           End Sub)
-        frmAccountingReport.btnDashboard2.PerformClick()
+        Forms.frmAccountingReport.btnDashboard2.PerformClick()
         Assert.Equal({"2", FormatCurrency(1000, 2)}.Concat(C(1500, 22.5, 60, 200, 12, 40, 80, 20, 30, 70)), tabs(0))
         Assert.Equal(C(200, 100, 30, 120, 50).Concat({"1", "1", "2", "1", "1", "1", "1"}), tabs(1))
         Assert.Equal(C(90, 2000, 2500, 1000), tabs(2))
-        frmDashboard2.Dispose()
+        Forms.frmDashboard2.Dispose()
         CloseAll()
     End Sub
 
@@ -90,8 +90,8 @@ Public Class AccountingReportTests
         Db.Fresh()
         Dialogs.Reset()
         Db.Exec("insert into Registration(UserID,UserType,Password,Name) values ('u1','User',@p0,'User One')", Encrypt("x"))
-        OpenFromMenu(frmMainMenu.btnUserRights)
-        Dim f As frmUserRights = frmUserRights
+        OpenFromMenu(Forms.frmMainMenu.btnUserRights)
+        Dim f As frmUserRights = Forms.frmUserRights
         f.cmbUserID.SelectedItem = "u1"
         Assert.Equal("User One", f.txtName.Text)
         Assert.Equal(35, f.dgw.Rows.Count)
@@ -131,7 +131,7 @@ Public Class AccountingReportTests
         Assert.Equal("Record Already Exists", Dialogs.LastMessage())
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from UserRights where UserID='u1'")))
         f.Close()
-        frmMainMenu.Close()
-        frmMainMenu.Dispose()
+        Forms.frmMainMenu.Close()
+        Forms.frmMainMenu.Dispose()
     End Sub
 End Class
