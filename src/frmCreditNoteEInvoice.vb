@@ -615,10 +615,10 @@ Public Class frmCreditNoteEInvoice
             con = New SqlClient.SqlConnection(cs)
             con.Open()
             cmd = con.CreateCommand
-            cmd.CommandText = "SELECT RTRIM(RegName),RTRIM(BuildingNo),RTRIM(StreetName),RTRIM(City),RTRIM(State),RTRIM(PinCode),RTRIM(TIN),RTRIM(CRN),RTRIM(PI) from Company"
+            cmd.CommandText = "SELECT RTRIM(RegName),RTRIM(BuildingNo),RTRIM(StreetName),RTRIM(City1),RTRIM(District),RTRIM(PinCode),RTRIM(TIN),RTRIM(CRN),RTRIM(PI) from Company"
             rdr = cmd.ExecuteReader
-            ' Only the first Company row is read. State fills the district, PinCode the postal
-            ' code, and TIN the TRN.
+            ' Only the first Company row is read (the fields frmEInvoiceSetting saves). PinCode
+            ' fills the postal code, and TIN the TRN.
             If rdr.Read Then
                 SellerRegName = rdr.Item(0).ToString
                 SellerBuildingNo = rdr.Item(1).ToString

@@ -28,4 +28,22 @@ Public Class frmMainMenu
         frmVATCalc.Show()
         frmVATCalc.Reset()
     End Sub
+
+    Private Sub btnSalesEInvoice_Click(sender As Object, e As EventArgs) Handles btnSalesEInvoice.Click
+        frmSalesEInvoiceX1.Show()
+        frmSalesEInvoiceX1.Reset()
+    End Sub
+
+    Private Sub btnCreditNoteEInvoice_Click(sender As Object, e As EventArgs) Handles btnCreditNoteEInvoice.Click
+        frmCreditNoteEInvoice.Show()
+        frmCreditNoteEInvoice.Reset()
+    End Sub
+
+    Private Sub btnEInvoiceSetting_Click(sender As Object, e As EventArgs) Handles btnEInvoiceSetting.Click
+        frmEInvoiceSetting.Show()
+    End Sub
+
+    Private Sub btnInvoiceCode_Click(sender As Object, e As EventArgs) Handles btnInvoiceCode.Click
+        frmInvoiceCode.Show()
+    End Sub
 End Class

@@ -564,7 +564,7 @@ Public Class frmSalesEInvoiceX1
             con = New SqlConnection(cs)
             con.Open()
             cmd = con.CreateCommand
-            cmd.CommandText = "SELECT RTRIM(RegName),RTRIM(BuildingNo),RTRIM(StreetName),RTRIM(City),RTRIM(State),RTRIM(PinCode),RTRIM(TIN),RTRIM(CRN),RTRIM(PI) from Company"
+            cmd.CommandText = "SELECT RTRIM(RegName),RTRIM(BuildingNo),RTRIM(StreetName),RTRIM(City1),RTRIM(District),RTRIM(PinCode),RTRIM(TIN),RTRIM(CRN),RTRIM(PI) from Company"
             rdr = cmd.ExecuteReader
             If rdr.Read = True Then
                 SellerRegName = rdr.GetValue(0).ToString
