@@ -24,9 +24,28 @@ Public Class frmMainMenu
         pnlScreens.Enabled = True
     End Sub
 
+    Private Sub btnDashboard_Click(sender As Object, e As EventArgs) Handles btnDashboard.Click
+        frmDashboard.Show()
+    End Sub
+
     Private Sub btnVATCalc_Click(sender As Object, e As EventArgs) Handles btnVATCalc.Click
         frmVATCalc.Show()
         frmVATCalc.Reset()
+    End Sub
+
+    Private Sub btnAccountingReport_Click(sender As Object, e As EventArgs) Handles btnAccountingReport.Click
+        frmAccountingReport.Show()
+    End Sub
+
+    Private Sub btnUserRights_Click(sender As Object, e As EventArgs) Handles btnUserRights.Click
+        frmUserRights.Show()
+        frmUserRights.Reset()
+    End Sub
+
+    Private Sub btnPOSReport_Click(sender As Object, e As EventArgs) Handles btnPOSReport.Click
+        frmPOSReport.lblUserID.Text = lblUser.Text
+        frmPOSReport.Reset()
+        frmPOSReport.Show()
     End Sub
 
     Private Sub btnSalesEInvoice_Click(sender As Object, e As EventArgs) Handles btnSalesEInvoice.Click
