@@ -7,7 +7,7 @@ Public Class EInvoiceTests
     Const Standard As String = "Standard tax invoice/فاتورة ضريبية قياسية"
     Const FirstPIH As String = "NWZlY2ViNjZmZmM4NmYzOGQ5NTI3ODZjNmQ2OTZjNzljMmRiYzIzOWRkNGU5MWI0NjcyOWQ3M2EyN2ZiNTdlOQ=="
 
-    ' Signs in on Forms.frmMainMenu and clicks the screen's button.
+    ' Signs in on frmMainMenu and clicks the screen's button.
     Private Sub Open(ByVal button As Func(Of Button))
         Forms.frmMainMenu.Show()
         Forms.frmMainMenu.txtUserID.Text = "admin"
