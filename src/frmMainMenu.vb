@@ -37,4 +37,37 @@ Public Class frmMainMenu
         frmVATCalc.Show()
         frmVATCalc.Reset()
     End Sub
+
+    Private Sub btnAccountingReport_Click(sender As Object, e As EventArgs) Handles btnAccountingReport.Click
+        frmAccountingReport.Show()
+    End Sub
+
+    Private Sub btnUserRights_Click(sender As Object, e As EventArgs) Handles btnUserRights.Click
+        frmUserRights.Show()
+        frmUserRights.Reset()
+    End Sub
+
+    Private Sub btnPOSReport_Click(sender As Object, e As EventArgs) Handles btnPOSReport.Click
+        frmPOSReport.lblUserID.Text = lblUser.Text
+        frmPOSReport.Reset()
+        frmPOSReport.Show()
+    End Sub
+
+    Private Sub btnSalesEInvoice_Click(sender As Object, e As EventArgs) Handles btnSalesEInvoice.Click
+        frmSalesEInvoiceX1.Show()
+        frmSalesEInvoiceX1.Reset()
+    End Sub
+
+    Private Sub btnCreditNoteEInvoice_Click(sender As Object, e As EventArgs) Handles btnCreditNoteEInvoice.Click
+        frmCreditNoteEInvoice.Show()
+        frmCreditNoteEInvoice.Reset()
+    End Sub
+
+    Private Sub btnEInvoiceSetting_Click(sender As Object, e As EventArgs) Handles btnEInvoiceSetting.Click
+        frmEInvoiceSetting.Show()
+    End Sub
+
+    Private Sub btnInvoiceCode_Click(sender As Object, e As EventArgs) Handles btnInvoiceCode.Click
+        frmInvoiceCode.Show()
+    End Sub
 End Class
