@@ -124,4 +124,11 @@ Module ConnectionString
         If printerName IsNot Nothing AndAlso Not IsDBNull(printerName) Then rpt.PrintOptions.PrinterName = printerName
         rpt.PrintToPrinter(1, True, 0, 0)
     End Sub
+
+    ' The quotation screen's rate, item discount and bill discount buttons follow the user's rights.
+    Public Sub CheckURPOS(ByVal UserID As String)
+        frmQuotation.btnChangeRate.Enabled = IsSaveAllowed(UserID, "Change Price(POS)")
+        frmQuotation.btnItemDiscount.Enabled = IsSaveAllowed(UserID, "Item Discount(POS)")
+        frmQuotation.btnBillDiscount.Enabled = IsSaveAllowed(UserID, "Bill Discount(POS)")
+    End Sub
 End Module

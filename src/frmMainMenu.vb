@@ -28,4 +28,9 @@ Public Class frmMainMenu
         frmVATCalc.Show()
         frmVATCalc.Reset()
     End Sub
+
+    Private Sub btnQuotation_Click(sender As Object, e As EventArgs) Handles btnQuotation.Click
+        frmQuotationButtonUI.lblUser.Text = lblUser.Text
+        frmQuotationButtonUI.Show()
+    End Sub
 End Class

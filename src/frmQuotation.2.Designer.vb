@@ -62,4 +62,52 @@ Partial Class frmQuotation
     Friend WithEvents Qty As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents dtpInvoiceDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblDateTime As System.Windows.Forms.Label
+    Friend WithEvents lblItems As System.Windows.Forms.Label
+    Friend WithEvents lblQty As System.Windows.Forms.Label
+    Friend WithEvents lblUserType As System.Windows.Forms.Label
+    Friend WithEvents txtAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtCC_ID As System.Windows.Forms.TextBox
+    Friend WithEvents txtCardProcessingFee As System.Windows.Forms.TextBox
+    Friend WithEvents txtCommission As System.Windows.Forms.TextBox
+    Friend WithEvents txtCommissionPer As System.Windows.Forms.TextBox
+    Friend WithEvents txtCompanyName As System.Windows.Forms.TextBox
+    Friend WithEvents txtDiscountAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtDiscountPer As System.Windows.Forms.TextBox
+    Friend WithEvents txtDisplayPort As System.Windows.Forms.TextBox
+    Friend WithEvents txtExchangeRate As System.Windows.Forms.TextBox
+    Friend WithEvents txtHoldID As System.Windows.Forms.TextBox
+    Friend WithEvents txtMargin As System.Windows.Forms.TextBox
+    Friend WithEvents txtMemberID As System.Windows.Forms.TextBox
+    Friend WithEvents txtOpenID As System.Windows.Forms.TextBox
+    Friend WithEvents txtQty As System.Windows.Forms.TextBox
+    Friend WithEvents txtSM_ID As System.Windows.Forms.TextBox
+    Friend WithEvents txtSalesmanID As System.Windows.Forms.TextBox
+    Friend WithEvents txtTRN As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalQty As System.Windows.Forms.TextBox
+    Friend WithEvents txtUserType As System.Windows.Forms.TextBox
+    Friend WithEvents txtVATAmount As System.Windows.Forms.TextBox
 End Class

@@ -320,7 +320,6 @@ Partial Public Class frmQuotation
                     .WriteTimeout = 2000
                 End With
                 com2.Open()
-                AddHandler com2.DataReceived, AddressOf com2_DataReceived
                 com2.WriteLine("S01" + Environment.NewLine)
             End If
             con.Close()

@@ -1957,7 +1957,6 @@ Partial Class frmQuotation
         '
         Me.btnKeyboard.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnKeyboard.BackColor = System.Drawing.Color.Transparent
-        Me.btnKeyboard.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnKeyboard.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.btnKeyboard.FlatAppearance.BorderSize = 0
         Me.btnKeyboard.FlatStyle = System.Windows.Forms.FlatStyle.Flat

@@ -18,10 +18,10 @@ Public Class frmQuotationButtonUI
     ''' Passes both hidden labels in the same order.
     ''' </summary>
     Private Sub btnMB_Click(sender As Object, e As EventArgs) Handles btnQL.Click
-        frmQuotationsRecord1.lblSet.Text = lblSet.Text
-        frmQuotationsRecord1.lblUser.Text = lblUser.Text
-        frmQuotationsRecord1.Reset()
-        frmQuotationsRecord1.ShowDialog()
+        frmQuotationsRecord.lblSet.Text = lblSet.Text
+        frmQuotationsRecord.lblUser.Text = lblUser.Text
+        frmQuotationsRecord.Reset()
+        frmQuotationsRecord.ShowDialog()
     End Sub
 
 End Class

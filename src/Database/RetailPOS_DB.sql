@@ -549,7 +549,8 @@ CREATE TABLE Registration (
   UserID nvarchar(100) PRIMARY KEY NOT NULL,
   UserType nvarchar(50) NOT NULL,
   Password nvarchar(250) NOT NULL,
-  Name nvarchar(250)
+  Name nvarchar(250),
+  PIN nvarchar(50)
 );
 
 CREATE TABLE Sales (
