@@ -232,7 +232,12 @@ Partial Public Class frmQuotation
         txtBarcode.Focus()
     End Sub
 
+    ' Mono raises CellValueChanged on every Value set, even of an equal value, so the sets below
+    ' would call this handler again without end; a nested call is skipped.
+    Private InCellValueChanged As Boolean
     Private Sub DataGridView1_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
+        If InCellValueChanged Then Exit Sub
+        InCellValueChanged = True
         Try
             If DataGridView1.Rows.Count > 0 Then
 
@@ -325,6 +330,8 @@ Partial Public Class frmQuotation
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            InCellValueChanged = False
         End Try
     End Sub
     Private Sub DataGridView1_MouseClick(sender As Object, e As MouseEventArgs) Handles DataGridView1.MouseClick
