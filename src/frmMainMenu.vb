@@ -70,4 +70,9 @@ Public Class frmMainMenu
     Private Sub btnInvoiceCode_Click(sender As Object, e As EventArgs) Handles btnInvoiceCode.Click
         frmInvoiceCode.Show()
     End Sub
+
+    Private Sub btnQuotation_Click(sender As Object, e As EventArgs) Handles btnQuotation.Click
+        frmQuotationButtonUI.lblUser.Text = lblUser.Text
+        frmQuotationButtonUI.Show()
+    End Sub
 End Class
