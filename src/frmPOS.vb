@@ -51,11 +51,16 @@ Public Class frmPOS
 
     ''' <summary>
     ''' Reprices every line as frmQuotation prices a changed line: amount = qty x rate, less the
-    ''' line discount; VAT carved out of (Inclusive) or added to (otherwise) the discounted amount.
+    ''' line discount (from its % or its amount, as frmSetItemDiscount was last set); VAT carved out of (Inclusive) or added to (otherwise) the discounted amount.
     ''' </summary>
     Public Sub Compute()
         For Each row As DataGridViewRow In DataGridView1.Rows
             Dim Amt As Double = Math.Round(Val(row.Cells("Qty").Value) * Val(row.Cells("SalesRate").Value), 2)
+            If frmSetItemDiscount.cmbDiscountType.SelectedIndex = 0 Then
+                row.Cells("Discount").Value = (Amt * Val(row.Cells("DiscountPer").Value) / 100).ToString("F")
+            ElseIf frmSetItemDiscount.cmbDiscountType.SelectedIndex = 1 Then
+                row.Cells("DiscountPer").Value = Math.Round(Val(row.Cells("Discount").Value) * 100 / Amt, 4)
+            End If
             Dim disamt As Double = Amt - Val(row.Cells("Discount").Value)
             Dim t As Double
             If txtTaxType.Text = "Inclusive" Then
@@ -80,6 +85,11 @@ Public Class frmPOS
 
     Public Sub Calc()
         Try
+            If frmSetBillDiscount.cmbDiscountType.SelectedIndex = 0 Then
+                txtEBDiscountAmount.Text = (GrandTotal() * Val(txtEBDiscountPer.Text) / 100).ToString("F")
+            ElseIf frmSetBillDiscount.cmbDiscountType.SelectedIndex = 1 Then
+                txtEBDiscountPer.Text = Math.Round(Val(txtEBDiscountAmount.Text) * 100 / GrandTotal(), 4)
+            End If
             Dim z As Double
             z = GrandTotal() - Val(txtEBDiscountAmount.Text) + Val(txtRoundOff.Text)
             z = Math.Round(z, 2)

@@ -1,0 +1,41 @@
+Imports RetailPOS
+
+' The item-discount dialog on the POS billing screen's selected line (lblSet "POS").
+Public Class POSDiscountTests
+
+    <Fact>
+    Public Sub ItemDiscountByPercentAndByAmountRepricesTheLineAndTotal()
+        Db.Fresh()
+        Dialogs.Reset()
+        Dim pos = Forms.frmPOS
+        pos.Show()
+        Try
+            pos.lblUID.Text = "admin"
+            ' 2 x 50 with 15% VAT added (Setting.SalesTax 'Exclusive').
+            pos.DataGridView1.Rows.Add(1, "P1", "Cola", "111", 2, "", "", 50, 0, 0, 15, 0, "", 0, 30, 0, "", "", "", "")
+            pos.DataGridView1.Rows(0).Selected = True
+
+            Dim dlg = Forms.frmSetItemDiscount
+            dlg.Show()
+            dlg.lblSet.Text = "POS"
+            dlg.cmbDiscountType.SelectedIndex = 0
+            dlg.txtDiscount.Text = "10"
+            dlg.btnOkay.PerformClick()
+            Assert.Equal("10.00", pos.DataGridView1.Rows(0).Cells("Discount").Value)
+            Assert.Equal("103.50", pos.lblGrandTotal.Text)
+
+            dlg = Forms.frmSetItemDiscount
+            dlg.Show()
+            dlg.lblSet.Text = "POS"
+            dlg.cmbDiscountType.SelectedIndex = 1
+            dlg.txtDiscount.Text = "20"
+            dlg.btnOkay.PerformClick()
+            Assert.Equal(20.0, pos.DataGridView1.Rows(0).Cells("DiscountPer").Value)
+            Assert.Equal("92.00", pos.lblGrandTotal.Text)
+            Assert.Empty(Dialogs.Messages)
+        Finally
+            Forms.frmSetItemDiscount = Nothing
+            Forms.frmPOS = Nothing
+        End Try
+    End Sub
+End Class
