@@ -57,8 +57,8 @@ Public Class Scale
     End Sub
 
     Public Sub Close()
-        output.Close()
-        input.Close()
+        output?.Close()
+        input?.Close()
     End Sub
 
 End Class
