@@ -5,10 +5,7 @@ Public Class AccountingReportTests
 
     ' Signs in as admin on frmMainMenu and clicks one of its screen buttons.
     Private Sub OpenFromMenu(ByVal button As Button)
-        Forms.frmMainMenu.Show()
-        Forms.frmMainMenu.txtUserID.Text = "admin"
-        Forms.frmMainMenu.txtPassword.Text = "admin"
-        Forms.frmMainMenu.btnSignIn.PerformClick()
+        SignIn()
         button.PerformClick()
     End Sub
 

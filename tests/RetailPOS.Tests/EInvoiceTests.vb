@@ -9,10 +9,7 @@ Public Class EInvoiceTests
 
     ' Signs in on frmMainMenu and clicks the screen's button.
     Private Sub Open(ByVal button As Func(Of Button))
-        Forms.frmMainMenu.Show()
-        Forms.frmMainMenu.txtUserID.Text = "admin"
-        Forms.frmMainMenu.txtPassword.Text = "admin"
-        Forms.frmMainMenu.btnSignIn.PerformClick()
+        SignIn()
         button().PerformClick()
     End Sub
 

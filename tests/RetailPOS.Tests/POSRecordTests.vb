@@ -19,10 +19,7 @@ Public Class POSRecordTests
 
     ' Signs in as admin and opens the POS record from the main menu, with invoice T-2 selected.
     Private Sub OpenRecord()
-        Forms.frmMainMenu.Show()
-        Forms.frmMainMenu.txtUserID.Text = "admin"
-        Forms.frmMainMenu.txtPassword.Text = "admin"
-        Forms.frmMainMenu.btnSignIn.PerformClick()
+        SignIn()
         Forms.frmMainMenu.btnPOSRecord.PerformClick()
         Forms.frmPOSRecord.DataGridView1.CurrentCell = Forms.frmPOSRecord.DataGridView1.Rows(1).Cells(0)
     End Sub

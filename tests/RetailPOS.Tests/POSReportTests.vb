@@ -38,10 +38,7 @@ Public Class POSReportTests
     End Sub
 
     Private Sub SignInAndOpen(user As String, password As String)
-        Forms.frmMainMenu.Show()
-        Forms.frmMainMenu.txtUserID.Text = user
-        Forms.frmMainMenu.txtPassword.Text = password
-        Forms.frmMainMenu.btnSignIn.PerformClick()
+        SignIn(user, password)
         Forms.frmMainMenu.btnPOSReport.PerformClick()
     End Sub
 

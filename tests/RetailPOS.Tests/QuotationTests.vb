@@ -44,10 +44,8 @@ Public Class QuotationTests
                                             user = f.lblUID.Text
                                             f.btnClose.PerformClick()
                                         End Sub)
-        Forms.frmMainMenu.Show()
         Try
-            Forms.frmMainMenu.lblUser.Text = "admin"
-            Forms.frmMainMenu.pnlScreens.Enabled = True
+            SignIn()
             Forms.frmMainMenu.btnQuotation.PerformClick()
             Forms.frmQuotationButtonUI.btnNQ.PerformClick()
             Assert.Equal("QT-0042-24", number)

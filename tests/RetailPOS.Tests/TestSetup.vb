@@ -7,4 +7,12 @@ Friend Module DefaultForms
             Return RetailPOS.My.MyProject.Forms
         End Get
     End Property
+
+    ' Signs in on the main menu, as the program starts.
+    Friend Sub SignIn(Optional user As String = "admin", Optional password As String = "admin")
+        Forms.frmMainMenu.Show()
+        Forms.frmMainMenu.txtUserID.Text = user
+        Forms.frmMainMenu.txtPassword.Text = password
+        Forms.frmMainMenu.btnSignIn.PerformClick()
+    End Sub
 End Module

@@ -87,10 +87,7 @@ Public Class WeighingScaleTests
                     work.Start()
                 End Sub)
 
-            menu.Show()
-            menu.txtUserID.Text = "admin"
-            menu.txtPassword.Text = "admin"
-            menu.btnSignIn.PerformClick()
+            SignIn()
             menu.btnQuotation.PerformClick()
             Forms.frmQuotationButtonUI.btnNQ.PerformClick()
 
