@@ -1680,9 +1680,9 @@ Public Class frmPOSReport
             report.SetParameterValue("PM1", PM1)
             report.SetParameterValue("V1", V1)
             report.SetParameterValue("R1", R1)
-            ' This viewer gets the whole-day range. Its email box is cleared before showing.
-            frmPOSReport_CRViewerX2.dtpDateFrom.Value = dtpDateFrom.Value
-            frmPOSReport_CRViewerX2.dtpDateTo.Value = dtpDateTo.Value
+            ' This viewer gets the whole-day range (To's date plus one day, as its queries end before To). Its email box is cleared before showing.
+            frmPOSReport_CRViewerX2.dtpDateFrom.Value = dtpDateFrom.Value.Date
+            frmPOSReport_CRViewerX2.dtpDateTo.Value = dtpDateTo.Value.Date.AddDays(1)
             frmPOSReport_CRViewerX2.txtEmailID.Text = ""
             frmPOSReport_CRViewerX2.CrystalReportViewer1.ReportSource = report
             frmPOSReport_CRViewerX2.ShowDialog()

@@ -91,11 +91,16 @@ Public Class POSReportTests
     End Sub
 
     <Fact>
-    Public Sub SummaryWithSoldItemsShowsInViewerX2ForWholeDays()
+    Public Sub SummaryWithSoldItemsShowsInViewerX2ForWholeDaysAndPrintsThem()
+        Dim file = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Printer", "Default.txt")
+        If IO.File.Exists(file) Then IO.File.Delete(file)
         SignInAndOpen("admin", "admin")
-        Dim text = Shown(Of frmPOSReport_CRViewerX2)(Forms.frmPOSReport.Button2, Function(f) f.CrystalReportViewer1.ReportSource)
+        Dim text = Shown(Of frmPOSReport_CRViewerX2)(Forms.frmPOSReport.Button2, Function(f) f.CrystalReportViewer1.ReportSource, Sub(f) f.btnPrint.PerformClick())
         Assert.StartsWith("rptRPOS" & vbCrLf & "p1 = " & Day & " 00:00:00", text)
         Assert.Contains("Cola" & vbTab & "3" & vbTab & "160", text)
+        Dim printed = IO.File.ReadAllText(file)
+        Assert.StartsWith("rptRPOSX3" & vbCrLf & "p1 = " & Day & " 00:00:00", printed)
+        Assert.Contains("Cola" & vbTab & "3" & vbTab & "160", printed)
     End Sub
 
     <Fact>
