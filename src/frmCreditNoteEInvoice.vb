@@ -81,7 +81,7 @@ Public Class frmCreditNoteEInvoice
                 Dim result = New Result()
                 invoice.ID = InvoiceNo
                 invoice.IssueDate = InvoiceDate.ToString("yyyy-MM-dd")
-                invoice.IssueTime = InvoiceDate.ToString("hh:mm:ss")
+                invoice.IssueTime = InvoiceDate.ToString("HH:mm:ss")
                 ' Type code 381 marks the document as a credit note. The name code sets it apart
                 ' from the standard branch, which uses 0100000.
                 invoice.invoiceTypeCode.id = 381
@@ -251,7 +251,7 @@ Public Class frmCreditNoteEInvoice
                 Dim result = New Result()
                 invoice.ID = InvoiceNo
                 invoice.IssueDate = InvoiceDate.ToString("yyyy-MM-dd")
-                invoice.IssueTime = InvoiceDate.ToString("hh:mm:ss")
+                invoice.IssueTime = InvoiceDate.ToString("HH:mm:ss")
                 invoice.invoiceTypeCode.id = 381
                 invoice.invoiceTypeCode.Name = "0100000" ' 0100000 standard invoices
                 invoice.DocumentCurrencyCode = "SAR"

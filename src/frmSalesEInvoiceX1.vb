@@ -66,7 +66,7 @@ Public Class frmSalesEInvoiceX1
                             'Fill Invoice Details  
                             objInvoice.ID = InvoiceNo
                             objInvoice.IssueDate = InvoiceDate.ToString("yyyy-MM-dd")
-                            objInvoice.IssueTime = InvoiceDate.ToString("hh:mm:ss")
+                            objInvoice.IssueTime = InvoiceDate.ToString("HH:mm:ss")
                             objInvoice.invoiceTypeCode.id = 388
                             ' This branch uses "0200000" as the type name, and the other branch
                             ' uses "0100000". Both use type code 388.
@@ -241,7 +241,7 @@ Public Class frmSalesEInvoiceX1
                             'Fill Invoice Details  
                             objInvoice.ID = InvoiceNo
                             objInvoice.IssueDate = InvoiceDate.ToString("yyyy-MM-dd")
-                            objInvoice.IssueTime = InvoiceDate.ToString("hh:mm:ss")
+                            objInvoice.IssueTime = InvoiceDate.ToString("HH:mm:ss")
                             objInvoice.invoiceTypeCode.id = 388
                             objInvoice.invoiceTypeCode.Name = "0100000"
                             objInvoice.DocumentCurrencyCode = "SAR" 'Constant

@@ -9,7 +9,7 @@ Public Class Invoice
     Public Property ID As String = ""
     ''' <summary>yyyy-MM-dd</summary>
     Public Property IssueDate As String = ""
-    ''' <summary>HH:mm:ss (the screens pass hh:mm:ss)</summary>
+    ''' <summary>HH:mm:ss</summary>
     Public Property IssueTime As String = ""
     Public Property invoiceTypeCode As New InvoiceTypeCode()
     Public Property DocumentCurrencyCode As String = "SAR"

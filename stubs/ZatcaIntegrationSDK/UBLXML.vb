@@ -219,7 +219,10 @@ Public Class UBLXML
             Money("RoundingAmount", l.NetAmount + l.Vat)
             w.WriteEndElement()
             Cac("Item")
-            Cbc("Name", l.Line.item.Name)
+            ' The screens hand on the item name already entity-escaped, so it is written as given.
+            w.WriteStartElement("cbc", "Name", NsCbc)
+            w.WriteRaw(If(l.Line.item.Name, ""))
+            w.WriteEndElement()
             WriteTaxCategory("ClassifiedTaxCategory", l.Category.ID, l.Category.Percent, False)
             w.WriteEndElement()
             Cac("Price")

@@ -47,16 +47,23 @@ Public Class EInvoiceTests
         Db.Exec("insert into Product (PID, ProductCode, ProductName) values (1, 'P1', 'Pen & Ink'), (2, 'P2', 'Ruler')")
     End Sub
 
-    ' An invoice of today with one item (Pen & Ink, 1 x 100 + 15% VAT).
+    ' An invoice of today, in the afternoon, with one item (Pen & Ink, 1 x 100 + 15% VAT).
     Private Sub Invoice(ByVal id As Integer, ByVal type As String, Optional ByVal custID As Integer = 0, Optional ByVal member As String = "", Optional ByVal status As String = "")
         Db.Exec("insert into InvoiceInfo (Inv_ID, InvoiceNo, InvoiceDate, DiscAmt, GrandTotal, TaxType, Member_ID, CustID, RoundOff, InvoiceType, Inv_Status) values (@p0, @p1, @p2, 0, 115, 'Exclusive', @p3, @p4, 0, @p5, @p6)",
-                id, "INV-" & id, Today.AddHours(8 + id), member, custID, type, status)
+                id, "INV-" & id, Today.AddHours(12 + id), member, custID, type, status)
         Db.Exec("insert into Invoice_Product (InvoiceID, ProductID, SalesRate, DiscountPer, Discount, VATPer, VAT, Qty, TotalAmount) values (@p0, 1, 100, 0, 0, 15, 15, 1, 115)", id)
     End Sub
 
     Private Sub CreditNote(ByVal id As Integer, ByVal salesID As Integer, Optional ByVal status As String = "")
-        Db.Exec("insert into SalesReturn (SR_ID, SRNo, Date, SalesID, GrandTotal, CN_Inv_Status) values (@p0, @p1, @p2, @p3, 115, @p4)", id, "SR-" & id, Today.AddHours(8 + id), salesID, status)
+        Db.Exec("insert into SalesReturn (SR_ID, SRNo, Date, SalesID, GrandTotal, CN_Inv_Status) values (@p0, @p1, @p2, @p3, 115, @p4)", id, "SR-" & id, Today.AddHours(12 + id), salesID, status)
         Db.Exec("insert into SalesReturn_Join (SalesReturnID, ProductID, Qty, SalesCost, DiscPer, DiscAmt, CGSTPer, CGSTAmt, ReturnQty, TotalAmount) values (@p0, 1, 1, 100, 0, 0, 15, 15, 1, 115)", id)
+    End Sub
+
+    ' The XML's issue time is on the 24-hour clock, and its item name reads back unescaped once.
+    Private Sub AssertIssueTimeAndItemName(ByVal file As String, ByVal time As String)
+        Dim doc = Xml.Linq.XDocument.Load(file)
+        Assert.Equal(time, doc.Descendants().First(Function(e) e.Name.LocalName = "IssueTime").Value)
+        Assert.Equal("Pen & Ink", doc.Descendants().First(Function(e) e.Name.LocalName = "Item").Elements().First(Function(e) e.Name.LocalName = "Name").Value)
     End Sub
 
     <Fact>
@@ -124,7 +131,7 @@ Public Class EInvoiceTests
                 Assert.Equal(44, r("InvoiceHash").ToString().Length)
                 Assert.True(Guid.TryParse(r("UUID").ToString(), Nothing))
                 Assert.Contains("REPORTED", Dialogs.Messages)
-                Assert.Single(Directory.GetFiles(".", "*INV-1.xml"))
+                AssertIssueTimeAndItemName(Directory.GetFiles(".", "*T130000_INV-1.xml").Single(), "13:00:00")
                 f.Close()
             End Sub)
     End Sub
@@ -234,6 +241,7 @@ Public Class EInvoiceTests
                 Assert.Equal(t.Rows(0)("CN_InvoiceHash"), t.Rows(1)("CN_PIH"))
                 Assert.True(Guid.TryParse(t.Rows(1)("CN_UUID").ToString(), Nothing))
                 Assert.Equal({"REPORTED", "CLEARED"}, Dialogs.Messages)
+                AssertIssueTimeAndItemName(Directory.GetFiles(".", "*T140000_SR-2.xml").Single(), "14:00:00")
                 f.Close()
             End Sub)
     End Sub
