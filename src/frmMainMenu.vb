@@ -22,6 +22,8 @@ Public Class frmMainMenu
         lblUser.Text = txtUserID.Text.Trim()
         txtPassword.Text = ""
         pnlScreens.Enabled = True
+        btnPOSRecord.Enabled = IsViewAllowed(lblUser.Text, "POS Record")
+        btnAccountingReport.Enabled = IsViewAllowed(lblUser.Text, "Accounting Report")
     End Sub
 
     Private Sub btnDashboard_Click(sender As Object, e As EventArgs) Handles btnDashboard.Click

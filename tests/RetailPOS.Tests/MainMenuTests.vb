@@ -27,6 +27,14 @@ Public Class MainMenuTests
 
             menu.btnVATCalc.PerformClick()
             Assert.True(Forms.frmVATCalc.Visible)
+            Assert.True(menu.btnAccountingReport.Enabled)
+
+            ' POS Record and Accounting Report follow the user's View right on them.
+            Db.Exec("insert into Registration (UserID, UserType, Password) values ('clerk', 'User', @p0)", Encrypt("clerk"))
+            Db.Exec("insert into UserRights (ModuleName, UR_View, UserID) values ('POS Record', 1, 'clerk'), ('Accounting Report', 0, 'clerk')")
+            SignIn("clerk", "clerk")
+            Assert.False(menu.btnAccountingReport.Enabled)
+            Assert.True(menu.btnPOSRecord.Enabled)
         Finally
             Forms.frmVATCalc.Close()
             menu.Close()
