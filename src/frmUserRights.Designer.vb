@@ -122,6 +122,7 @@ Partial Class frmUserRights
         DataGridViewCellStyle5.SelectionForeColor = System.Drawing.Color.Black
         Me.dgw.RowsDefaultCellStyle = DataGridViewCellStyle5
         Me.dgw.RowTemplate.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgw.RowTemplate.MinimumHeight = 24
         Me.dgw.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.dgw.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgw.Size = New System.Drawing.Size(977, 480)

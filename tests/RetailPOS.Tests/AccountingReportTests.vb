@@ -53,6 +53,7 @@ Public Class AccountingReportTests
         Dialogs.Handle(Of frmDashboard1)(Sub(f)
                                               labels = {f.lblCashSales.Text, f.lblSales.Text, f.lblPurchase.Text, f.lblReceipt.Text, f.lblQuotations.Text, f.lblExpenses.Text, f.lblPurchaseOrders.Text, f.lblSalesReturn.Text, f.lblPurchaseReturn.Text, f.lblPayments.Text}
                                               points = f.Chart1.Series("Transactions").Points.Select(Function(p) p.YValues(0)).ToArray()
+                                              DashboardTests.AssertFiguresUnderTheirHeadings(f)
                                               f.Close()
                                           End Sub)
         Forms.frmAccountingReport.btnDashboard1.PerformClick()

@@ -3,6 +3,15 @@ Imports System.Windows.Forms.DataVisualization.Charting
 
 Public Class DashboardTests
 
+    ' Each figure stands in the column of its heading (the heading and figure rows have columns of nearly equal width).
+    Friend Shared Sub AssertFiguresUnderTheirHeadings(ByVal f As Form)
+        Dim pairs = {"Label14", "lblCashSales", "Label12", "lblSales", "Label22", "lblPurchase", "Label16", "lblReceipt", "Label31", "lblQuotations",
+                     "Label25", "lblExpenses", "Label26", "lblPurchaseOrders", "Label24", "lblSalesReturn", "Label1", "lblPurchaseReturn", "Label23", "lblPayments"}
+        For i = 0 To pairs.Length - 1 Step 2
+            Assert.InRange(f.Controls.Find(pairs(i + 1), True)(0).Left - f.Controls.Find(pairs(i), True)(0).Left, -10, 10)
+        Next
+    End Sub
+
     <Fact>
     Public Sub LoadShowsTodaysSumsInLabelsAndChart()
         Db.Fresh()
@@ -28,6 +37,7 @@ Public Class DashboardTests
             Assert.Equal(FormatCurrency(800, 2), Forms.frmDashboard.lblPurchase.Text)
             Assert.Equal(FormatCurrency(250, 2), Forms.frmDashboard.lblQuotations.Text)
             Assert.Equal(FormatCurrency(0, 2), Forms.frmDashboard.lblExpenses.Text)
+            AssertFiguresUnderTheirHeadings(Forms.frmDashboard)
 
             Dim points = Forms.frmDashboard.Chart1.Series("Transactions").Points
             Assert.Equal(10, points.Count)

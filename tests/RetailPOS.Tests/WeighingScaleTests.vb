@@ -12,10 +12,10 @@ Public Class WeighingScaleTests
     Private Shared Sub mono_dllmap_insert(assembly As IntPtr, dll As String, func As String, tdll As String, tfunc As String)
     End Sub
 
-    ' Mono's SerialPort.Open sets DTR and RTS through MonoPosixHelper's set_signal, which lets a
-    ' pseudo-terminal through only when TIOCMGET fails with EINVAL; Linux answers ENOTTY, so Open
-    ' throws on a pty. set_signal is pointed at libc's isatty, which returns 1 on a terminal, as
-    ' set_signal does for a pseudo-terminal.
+    ' Mono's SerialPort.Open reads the modem lines through MonoPosixHelper's set_signal (TIOCMGET),
+    ' whatever DtrEnable and RtsEnable say; on a pseudo-terminal TIOCMGET answers ENOTTY, and Mono
+    ' 6.8's set_signal then fails, so Open throws on a pty. set_signal is pointed at libc's isatty,
+    ' which returns 1 on a terminal, as set_signal does when it succeeds.
     Shared Sub New()
         mono_dllmap_insert(IntPtr.Zero, "MonoPosixHelper", "set_signal", "libc.so.6", "isatty")
         mono_dllmap_insert(IntPtr.Zero, "MonoPosixHelper", Nothing, "libMonoPosixHelper.so", Nothing)
@@ -62,11 +62,11 @@ Public Class WeighingScaleTests
                             work.Stop()
                             Try
                                 com2 = GetType(frmQuotation).GetProperty("com2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                                ' Mono's SerialPort never raises DataReceived. As the Windows runtime
-                                ' does when bytes arrive, the test waits until the port has them and
-                                ' raises the event (here on the UI thread) through SerialPort's own
-                                ' OnDataReceived, which calls each handler subscribed to it: the
-                                ' program's com2_DataReceived.
+                                ' Mono's SerialPort never raises DataReceived. The test waits until the
+                                ' port has a whole reply and raises the event once for it, on the UI
+                                ' thread (the Windows runtime raises it on a thread of its own as bytes
+                                ' arrive), through SerialPort's own OnDataReceived, which calls each
+                                ' handler subscribed to it: the program's com2_DataReceived.
                                 Dim raise = Sub() GetType(SerialPort).GetMethod("OnDataReceived", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(SerialDataReceivedEventArgs)}, Nothing).Invoke(com2, {Nothing})
                                 ' Timer3 asks for the weight every 7 s: "S11 1250" CR LF comes back.
                                 weighed = WaitFor(Function() com2.BytesToRead >= 10, 10000)
