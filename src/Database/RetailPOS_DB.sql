@@ -2,19 +2,7 @@
 
 CREATE TABLE Bank (BankName nvarchar(150) PRIMARY KEY NOT NULL);
 
-CREATE TABLE BankAccountLedger (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, AccNo nvarchar(50));
-
-CREATE TABLE BankAccountRegistration (AccountNo nvarchar(50) PRIMARY KEY NOT NULL, BranchID int);
-
-CREATE TABLE BankBranch (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, BankName nvarchar(150));
-
-CREATE TABLE CardProcessing (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, InvoiceID int);
-
 CREATE TABLE Category (CategoryName nvarchar(150) PRIMARY KEY NOT NULL, BColor int);
-
-CREATE TABLE ClockIN (ID int IDENTITY(1,1) PRIMARY KEY NOT NULL);
-
-CREATE TABLE ClockOUT (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, ClockInID int);
 
 CREATE TABLE Company (
   Id int IDENTITY(1,1) PRIMARY KEY NOT NULL,
@@ -78,8 +66,6 @@ CREATE TABLE CreditCustomer (
   PI nvarchar(50)
 );
 
-CREATE TABLE CreditCustomerLedger (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, CreditCustomer_ID int);
-
 CREATE TABLE CreditCustomerPayment (
   Id int IDENTITY(1,1) PRIMARY KEY NOT NULL,
   CreditCustomer_ID int,
@@ -105,25 +91,6 @@ CREATE TABLE Customer (
   PI nvarchar(50)
 );
 
-CREATE TABLE CustomerMaster (
-  Cid int PRIMARY KEY NOT NULL,
-  CName nvarchar(250),
-  ContactNo nvarchar(150),
-  RS nvarchar(150),
-  RC nvarchar(150),
-  RAx nvarchar(150),
-  RAd nvarchar(150),
-  RI nvarchar(150),
-  LS nvarchar(150),
-  LC nvarchar(150),
-  LAx nvarchar(150),
-  LAd nvarchar(150),
-  LI nvarchar(150),
-  Remarks nvarchar(250),
-  RegisteredDate datetime,
-  Active nvarchar(10)
-);
-
 CREATE TABLE DiscountSetting (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, UserID nvarchar(100), MaxDiscPerAllowed decimal(18,2));
 
 CREATE TABLE EmailSetting (
@@ -137,10 +104,6 @@ CREATE TABLE EmailSetting (
 );
 
 CREATE TABLE Expense (ExpenseName nvarchar(150) PRIMARY KEY NOT NULL, ExpenseType nvarchar(150));
-
-CREATE TABLE ExpenseType (Type nvarchar(150) PRIMARY KEY NOT NULL);
-
-CREATE TABLE FundDeposit (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, AccNo nvarchar(50));
 
 CREATE TABLE InvoiceCode (
   ID int IDENTITY(1,1) PRIMARY KEY NOT NULL,
@@ -224,42 +187,6 @@ CREATE TABLE LedgerBook (
 
 CREATE TABLE Logs (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, UserID nvarchar(100), Date datetime, Operation nvarchar(max));
 
-CREATE TABLE LoyaltyMember (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, MemberID nvarchar(50) NOT NULL);
-
-CREATE TABLE LoyaltyMemberLedgerBook (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, MemberID nvarchar(50));
-
-CREATE TABLE POS_ClosingCash (
-  ClosingID int PRIMARY KEY NOT NULL,
-  OpenID int NOT NULL,
-  ClosingDate datetime,
-  ClosingBalance decimal(18,2),
-  AdjustedBalance decimal(18,2),
-  Reason nvarchar(250)
-);
-
-CREATE TABLE POS_HoldBill (Hold_ID nvarchar(50) PRIMARY KEY NOT NULL, OpenID int);
-
-CREATE TABLE POS_HoldBillItems (
-  HBI_ID int IDENTITY(1,1) PRIMARY KEY NOT NULL,
-  HoldID nvarchar(50),
-  ProductID int,
-  Barcode nvarchar(50),
-  MfgDate nvarchar(50),
-  ExpiryDate nvarchar(50),
-  SalesRate decimal(18,2),
-  DiscountPer decimal(18,2),
-  Discount decimal(18,2),
-  VATPer decimal(18,2),
-  VAT decimal(18,2),
-  Qty float,
-  TotalAmount decimal(18,2),
-  PurchaseRate decimal(18,2),
-  Margin decimal(18,2),
-  MarginPer decimal(18,2),
-  SN nvarchar(250),
-  FreeQty float
-);
-
 CREATE TABLE POS_OpeningCash (
   OpenID int PRIMARY KEY NOT NULL,
   TillDetails nvarchar(150),
@@ -297,8 +224,6 @@ CREATE TABLE Payment (
   PaymentMode nvarchar(100),
   Amount decimal(18,2)
 );
-
-CREATE TABLE Payment_Withdraw (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, AccountFrom nvarchar(50));
 
 CREATE TABLE Payroll (
   ID int PRIMARY KEY NOT NULL,
@@ -406,18 +331,6 @@ CREATE TABLE Product (
   Rate4 decimal(18,2)
 );
 
-CREATE TABLE ProductLocation (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, ProductID int, RackNo nvarchar(50));
-
-CREATE TABLE Product_OpeningStock (
-  PS_ID int IDENTITY(1,1) PRIMARY KEY NOT NULL,
-  ProductID int NOT NULL,
-  StorageType nvarchar(50),
-  Warehouse_Store nvarchar(150),
-  Qty decimal(18,2),
-  ExpiryDate nvarchar(50),
-  ManufacturingDate nvarchar(50)
-);
-
 CREATE TABLE Promotion (
   Id int IDENTITY(1,1) PRIMARY KEY NOT NULL,
   EntryDate datetime,
@@ -463,29 +376,11 @@ CREATE TABLE PurchaseOrder (
   GrandTotal decimal(18,2)
 );
 
-CREATE TABLE PurchaseOrder_Join (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, PurchaseOrderID int NOT NULL, ProductID int);
-
 CREATE TABLE PurchaseReturn (
   PR_ID int PRIMARY KEY NOT NULL,
   PurchaseID int,
   Date datetime,
   GrandTotal decimal(18,2)
-);
-
-CREATE TABLE PurchaseReturn_Join (
-  PRJ_ID int IDENTITY(1,1) PRIMARY KEY NOT NULL,
-  PurchaseReturnID int NOT NULL,
-  ProductID int,
-  Qty decimal(18,2),
-  Price decimal(18,2),
-  TotalAmount decimal(18,2),
-  Warehouse_Store nvarchar(150),
-  SalesCost decimal(18,2),
-  Barcode nvarchar(50),
-  ExpiryDate nvarchar(50),
-  ManufacturingDate nvarchar(50),
-  ReturnQty decimal(18,2),
-  StorageType nvarchar(50)
 );
 
 CREATE TABLE Purchase_Join (
@@ -612,89 +507,13 @@ CREATE TABLE SalesReturn_Join (
   TotalAmount decimal(18,2)
 );
 
-CREATE TABLE Sales_Product (
-  SP_ID int IDENTITY(1,1) PRIMARY KEY NOT NULL,
-  SalesID int NOT NULL,
-  ProductID int NOT NULL,
-  Warehouse nvarchar(150) NOT NULL,
-  QtyPerCarton int NOT NULL,
-  TotalQty int NOT NULL,
-  PricePerQtyBC decimal(18,2) NOT NULL,
-  CurrencyCode nvarchar(50) NOT NULL,
-  Total_SalesdCurrency decimal(18,2) NOT NULL,
-  ExchangeRate decimal(18,2) NOT NULL,
-  PricePerQty decimal(18,2) NOT NULL,
-  Total_QuotedCurrency decimal(18,2) NOT NULL,
-  DiscountPer decimal(18,2) NOT NULL,
-  Discount decimal(18,2) NOT NULL,
-  VATPer decimal(18,2) NOT NULL,
-  VAT decimal(18,2) NOT NULL,
-  AdditionalVAT decimal(18,2) NOT NULL,
-  AdditionalVATPer decimal(18,2) NOT NULL,
-  TotalAmount decimal(18,2) NOT NULL
-);
-
-CREATE TABLE Salesman_Commission (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, InvoiceID int);
-
 CREATE TABLE Setting (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, SalesTax nvarchar(50));
-
-CREATE TABLE StockAdjustment_Store (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, ProductID int);
-
-CREATE TABLE StockAdjustment_Warehouse (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, ProductID int, Warehouse nvarchar(150));
-
-CREATE TABLE StockTransfer (ST_ID int PRIMARY KEY NOT NULL, CompanyID int);
-
-CREATE TABLE StockTransfer_Join (
-  STJ_ID int IDENTITY(1,1) PRIMARY KEY NOT NULL,
-  StockTransferID int NOT NULL,
-  Warehouse nvarchar(150) NOT NULL,
-  ProductID int NOT NULL,
-  Barcode nvarchar(50),
-  SalesRate decimal(18,2),
-  ManufacturingDate nvarchar(50),
-  ExpiryDate nvarchar(50),
-  Qty decimal(18,2)
-);
-
-CREATE TABLE StockTransfer_Join_S2W (
-  STJ_ID int IDENTITY(1,1) PRIMARY KEY NOT NULL,
-  StockTransferID int NOT NULL,
-  ProductID int NOT NULL
-);
-
-CREATE TABLE StockTransfer_Join_W2W (
-  STJ_ID int IDENTITY(1,1) PRIMARY KEY NOT NULL,
-  StockTransferID int NOT NULL,
-  Warehouse nvarchar(150) NOT NULL,
-  ProductID int NOT NULL,
-  Barcode nvarchar(50),
-  SalesRate decimal(18,2),
-  ManufacturingDate nvarchar(50),
-  ExpiryDate nvarchar(50),
-  Qty decimal(18,2)
-);
-
-CREATE TABLE StockTransfer_S2W (ST_ID int PRIMARY KEY NOT NULL, Warehouse nvarchar(150));
-
-CREATE TABLE StockTransfer_W2W (ST_ID int PRIMARY KEY NOT NULL, Warehouse nvarchar(150));
 
 CREATE TABLE Supplier (ID int PRIMARY KEY NOT NULL, SupplierID nvarchar(50));
 
 CREATE TABLE TaxMaster (TaxName nvarchar(150) PRIMARY KEY NOT NULL, TaxType nvarchar(150), Percentage decimal(18,2));
 
 CREATE TABLE TaxType (Type nvarchar(150) PRIMARY KEY NOT NULL);
-
-CREATE TABLE Temp_Stock (
-  Id int IDENTITY(1,1) PRIMARY KEY NOT NULL,
-  ProductID int NOT NULL,
-  Warehouse nvarchar(150) NOT NULL,
-  Barcode nvarchar(50),
-  PurchaseRate decimal(18,2),
-  SalesRate decimal(18,2),
-  Qty decimal(18,2),
-  ExpiryDate nvarchar(50),
-  ManufacturingDate nvarchar(50)
-);
 
 CREATE TABLE Temp_Stock_Company (
   Id int IDENTITY(1,1) PRIMARY KEY NOT NULL,
@@ -723,12 +542,6 @@ CREATE TABLE Voucher (
   PaymentMode nvarchar(100),
   GrandTotal decimal(18,2)
 );
-
-CREATE TABLE Voucher_OtherDetails (Id int IDENTITY(1,1) PRIMARY KEY NOT NULL, VoucherID int NOT NULL, Particulars nvarchar(150));
-
-CREATE TABLE Warehouse (WarehouseName nvarchar(150) PRIMARY KEY NOT NULL, WarehouseType nvarchar(150));
-
-CREATE TABLE WarehouseType (Type nvarchar(150) PRIMARY KEY NOT NULL);
 
 INSERT INTO Registration (UserID, UserType, Password, Name) VALUES ('admin', 'Admin', 'lgYWFbv1UwSH+tbBIsPivw==', 'Administrator');
 
