@@ -111,7 +111,8 @@ Public Class frmEInvoiceSetting
             cmd.Parameters.AddWithValue("@d8", txtPostalCode.Text)
             cmd.Parameters.AddWithValue("@d9", txtCRN.Text)
             cmd.Parameters.AddWithValue("@d10", txtTRN.Text)
-            cmd.ExecuteReader()
+            cmd.ExecuteNonQuery()
+            con.Close()
           
             MessageBox.Show("حفظ بنجاح", "بيانات", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' Reloading shows the values as the database now holds them, trimmed.
