@@ -43,7 +43,7 @@ Public Class frmEnterRate
                     ' The cell gets the text exactly as typed, not the parsed number.
                     row.Cells(7).Value = txtRate.Text
                     '**************************CUSTOMER DISPLAY*********************************
-                    If frmPOS.txtColoredCustomerDisplay.Text = "Yes" Then
+                    If frmPOS.txtColoredCustomerDisplay.Text = "Yes" AndAlso Screen.AllScreens.Length > 1 Then
 
                         Dim index As Integer
                         ' The row index comes from CurrentCell, not from the selected row. The
@@ -52,9 +52,9 @@ Public Class frmEnterRate
                         index = frmPOS.DataGridView1.CurrentCell.RowIndex
                         'addding data to the secondary monitor gridview
                         Dim obj As Screen = Screen.AllScreens(1)
-                        ' Screen.AllScreens(1) above needs a second monitor. Without one it throws
-                        ' into the Catch after cell 7 has already been updated, and Compute, Calc
-                        ' and Close are skipped.
+                        ' Screen.AllScreens(1) above needs a second monitor, so this block is
+                        ' skipped when only one monitor is present, and Compute, Calc and Close
+                        ' still run.
                         frmSecondaryDisplay.StartPosition = FormStartPosition.Manual
                         frmSecondaryDisplay.Location = obj.Bounds.Location + New Point(100, 100)
                         frmSecondaryDisplay.DataGridView1.Rows(index).Cells(0).Value = frmPOS.DataGridView1.Rows(index).Cells(2).Value
@@ -96,7 +96,7 @@ Public Class frmEnterRate
                     frmPOS1.txtBarcode.Focus()
                     row.Cells(7).Value = txtRate.Text
                     '******************************CUSTOMER DISPLAY******************
-                    If frmPOS1.txtColoredCustomerDisplay.Text = "Yes" Then
+                    If frmPOS1.txtColoredCustomerDisplay.Text = "Yes" AndAlso Screen.AllScreens.Length > 1 Then
 
                         Dim index As Integer
                         index = frmPOS1.DataGridView1.CurrentCell.RowIndex
@@ -170,15 +170,14 @@ Public Class frmEnterRate
             updatedText = updatedText.Substring(0, selectionStart) & keyChar & updatedText.Substring(selectionStart + selectionLength)
 
             ' Check the length of the resulting number
-            Dim number As Integer
-            If Integer.TryParse(updatedText, number) AndAlso updatedText.Length > 16 Then
+            Dim number As Decimal
+            If Decimal.TryParse(updatedText, number) AndAlso updatedText.Length > 16 Then
                 e.Handled = True
             Else
                 ' Check decimal places limit
-                Dim value As Double
-                If Double.TryParse(updatedText, value) AndAlso (updatedText.IndexOf("."c) < updatedText.Length - 3) Then
-                    ' Allow the keypress and text
-                    e.Handled = False
+                If updatedText.IndexOf("."c) <> updatedText.LastIndexOf("."c) OrElse (updatedText.IndexOf("."c) >= 0 AndAlso updatedText.IndexOf("."c) < updatedText.Length - 3) Then
+                    ' Block a second dot or a third decimal digit
+                    e.Handled = True
                 End If
             End If
         Else
