@@ -141,7 +141,8 @@ Public Class frmInvoiceCode
                     cmd.Parameters.AddWithValue("@d16", txtRIS.Text)
                     cmd.Parameters.AddWithValue("@d17", txtPIPS.Text)
                     cmd.Parameters.AddWithValue("@d18", txtVS.Text)
-                    cmd.ExecuteReader()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
                     MessageBox.Show("Successfully Saved", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ' Reloading puts the new row's ID into txtID, so a second Save updates that
                     ' row instead of inserting another.
@@ -175,7 +176,8 @@ Public Class frmInvoiceCode
                     cmd.Parameters.AddWithValue("@d17", txtRIS.Text)
                     cmd.Parameters.AddWithValue("@d18", txtPIPS.Text)
                     cmd.Parameters.AddWithValue("@d19", txtVS.Text)
-                    cmd.ExecuteReader()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
                     MessageBox.Show("Successfully Saved", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Getdata()
                 End If
