@@ -118,10 +118,12 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
-            ' The check's reader is still open on the previous connection, so the report queries
-            ' get a connection of their own.
+            ' The check's connection is closed first, and the report queries get a connection
+            ' of their own.
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             ' The INNER JOIN drops invoices whose OpenID has no POS_OpeningCash row. The existence
@@ -137,6 +139,7 @@ Public Class frmPOSReport
             dtable2 = New DataTable()
             adp.Fill(dtable)
             adp2.Fill(dtable2)
+            con.Close()
             ds = New DataSet()
             ds.Tables.Add(dtable)
             ds.Tables.Add(dtable2)
@@ -207,11 +210,13 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
 
-            ' The check's reader still holds the previous connection. The adapters built below are
-            ' bound to this new one.
+            ' The check's connection is closed first. The adapters built below are bound to this
+            ' new one.
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
 
@@ -423,6 +428,7 @@ Public Class frmPOSReport
             adpC.Fill(dtC)
             adpF.Fill(dtD)
             adpG.Fill(dtE)
+            cmdA.Connection.Close()
             ds = New DataSet
             ' Tables added without a name are named Table1, Table2 and so on, in the order they
             ' are added. This Add sequence therefore decides which result each report table reads.
@@ -506,10 +512,12 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
             ' The chart form's default instance is shown modally, so this handler waits until it
             ' is closed.
+            con.Close()
             frmBestSellingItems_Chart.ChartX()
             frmBestSellingItems_Chart.ShowDialog()
         Catch ex As Exception
@@ -534,8 +542,10 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            con.Close()
             frmLeastSellingItems_Chart.ChartX()
             frmLeastSellingItems_Chart.ShowDialog()
         Catch ex As Exception
@@ -560,8 +570,10 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            con.Close()
             frmBestSellingCategories_Chart.ChartX()
             frmBestSellingCategories_Chart.ShowDialog()
         Catch ex As Exception
@@ -586,8 +598,10 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            con.Close()
             frmLeastSellingCategories_Chart.ChartX()
             frmLeastSellingCategories_Chart.ShowDialog()
         Catch ex As Exception
@@ -612,8 +626,10 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            con.Close()
             frmMostSalesByUser_Chart.ChartX()
             frmMostSalesByUser_Chart.ShowDialog()
         Catch ex As Exception
@@ -652,8 +668,10 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             ' Year(InvoiceDate) has no alias, so the DataTable names that column Column1, and the
@@ -675,6 +693,7 @@ Public Class frmPOSReport
             report.SetParameterValue("p1", dtpDateFrom.Value.Date)
             report.SetParameterValue("p2", dtpDateTo.Value.Date)
             report.SetParameterValue("p3", "Credit Card Sales Ledger")
+            con.Close()
             frmReport.CrystalReportViewer1.ReportSource = report
             frmReport.ShowDialog()
             report.Dispose()
@@ -703,8 +722,10 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             cmd = New SqlCommand("Select InvoiceNo,InvoiceDate,PaymentMode,Amount,Year(InvoiceDate) from InvoiceInfo INNER JOIN Invoice_Payment ON InvoiceInfo.Inv_ID=Invoice_Payment.InvoiceID where InvoiceDate > = @d1 and InvoiceDate < @d2 and PaymentMode='Cash' order by InvoiceDate", con)
@@ -717,6 +738,7 @@ Public Class frmPOSReport
             ds = New DataSet()
             ds.Tables.Add(dtable)
             ds.WriteXmlSchema("SalesByPaymentModeXZ.xml")
+            con.Close()
             ' The cash layout differs from the other ledgers: it also takes the change total as
             ' p4.
             Dim report As New rptSalesByPaymentModeByCash
@@ -780,8 +802,10 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             cmd = New SqlCommand("Select InvoiceNo,InvoiceDate,PaymentMode,Amount,Year(InvoiceDate) from InvoiceInfo INNER JOIN Invoice_Payment ON InvoiceInfo.Inv_ID=Invoice_Payment.InvoiceID where InvoiceDate > = @d1 and InvoiceDate < @d2 and PaymentMode='Debit Card' order by InvoiceDate", con)
@@ -799,6 +823,7 @@ Public Class frmPOSReport
             report.SetParameterValue("p1", dtpDateFrom.Value.Date)
             report.SetParameterValue("p2", dtpDateTo.Value.Date)
             report.SetParameterValue("p3", "Debit Card Sales Ledger")
+            con.Close()
             frmReport.CrystalReportViewer1.ReportSource = report
             frmReport.ShowDialog()
             report.Dispose()
@@ -830,8 +855,10 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             ' This list must stay identical to the one in the existence check above, or the check
@@ -851,6 +878,7 @@ Public Class frmPOSReport
             report.SetParameterValue("p1", dtpDateFrom.Value.Date)
             report.SetParameterValue("p2", dtpDateTo.Value.Date)
             report.SetParameterValue("p3", "Wallet Sales Ledger")
+            con.Close()
             frmReport.CrystalReportViewer1.ReportSource = report
             frmReport.ShowDialog()
             report.Dispose()
@@ -883,8 +911,10 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             cmd = New SqlCommand("Select InvoiceNo,InvoiceDate,PaymentMode,Amount,Year(InvoiceDate) from InvoiceInfo INNER JOIN Invoice_Payment ON InvoiceInfo.Inv_ID=Invoice_Payment.InvoiceID where InvoiceDate > = @d1 and InvoiceDate < @d2 and PaymentMode='Credit Customer' order by InvoiceDate", con)
@@ -902,6 +932,7 @@ Public Class frmPOSReport
             report.SetParameterValue("p1", dtpDateFrom.Value.Date)
             report.SetParameterValue("p2", dtpDateTo.Value.Date)
             report.SetParameterValue("p3", "Credit Customer Sales Ledger")
+            con.Close()
             frmReport.CrystalReportViewer1.ReportSource = report
             frmReport.ShowDialog()
             report.Dispose()
@@ -934,8 +965,10 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             cmd = New SqlCommand("Select InvoiceNo,InvoiceDate,PaymentMode,Amount,Year(InvoiceDate) from InvoiceInfo INNER JOIN Invoice_Payment ON InvoiceInfo.Inv_ID=Invoice_Payment.InvoiceID where InvoiceDate > = @d1 and InvoiceDate < @d2 order by InvoiceDate", con)
@@ -948,6 +981,7 @@ Public Class frmPOSReport
             ds = New DataSet()
             ds.Tables.Add(dtable)
             ds.WriteXmlSchema("SalesByPaymentModeXZ.xml")
+            con.Close()
             ' Uses the cash layout so the change total can be shown beside the full list.
             Dim report As New rptSalesByPaymentModeByCash
             report.SetDataSource(ds)
@@ -1007,6 +1041,7 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
 
@@ -1014,6 +1049,7 @@ Public Class frmPOSReport
             ' never shows it.
             Me.Cursor = Cursors.WaitCursor
             Timer1.Enabled = True
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             ' Rows are grouped on category, name, barcode and both rates, so one product sold at
@@ -1110,9 +1146,11 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
 
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             cmdX = New SqlCommand("SELECT * from Company", con)
@@ -1312,6 +1350,7 @@ Public Class frmPOSReport
             adpD.Fill(dt05)
             adpF.Fill(dt06)
             adpG.Fill(dt07)
+            cmdA.Connection.Close()
             ds = New DataSet
             ' Table1 to Table7 follow this Add order: company, users, category totals, category
             ' quantities, products, payment modes, tills. Reordering the Fill or Add lines changes
@@ -1403,6 +1442,8 @@ Public Class frmPOSReport
 
             frmReport.CrystalReportViewer1.ReportSource = report
             frmReport.ShowDialog()
+            report.Close()
+            report.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -1446,9 +1487,11 @@ Public Class frmPOSReport
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
 
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             cmdX = New SqlCommand("SELECT * from Company", con)
@@ -1645,6 +1688,7 @@ Public Class frmPOSReport
             adpD.Fill(dt05)
             adpF.Fill(dt06)
             adpG.Fill(dt07)
+            cmdA.Connection.Close()
             ds = New DataSet
             ' Same positional naming as the other with-items report. Table5 is the product list
             ' from cmdD, so both reports expect seven tables in this order.
