@@ -40,9 +40,10 @@ Public Class frmPOSReport_CRViewerX1
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
-            ' The connection is closed only on the path that goes on to send.
+            ' The connection is closed before going on to send.
             con.Close()
             Dim a As Boolean = CheckForInternetConnection()
             If a = True Then
@@ -73,6 +74,8 @@ Public Class frmPOSReport_CRViewerX1
                     End If
                     MessageBox.Show("Successfully sent", "Mail", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
+                rdr1.Close()
+                con.Close()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -106,8 +109,11 @@ Public Class frmPOSReport_CRViewerX1
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            rdr.Close()
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             Dim cmd21 As SqlCommand
@@ -155,6 +161,7 @@ Public Class frmPOSReport_CRViewerX1
             Dim da12 As New System.Data.SqlClient.SqlDataAdapter(cmd12)
 
             Dim cmd13 As SqlCommand
+            con.Close()
             con = New SqlConnection(cs)
             con.Open()
             cmd13 = con.CreateCommand()
