@@ -46,6 +46,7 @@ Public Class frmPOSReport_CRViewerX2
                     If rdr IsNot Nothing Then
                         rdr.Close()
                     End If
+                    con.Close()
                     Return
                 End If
                 con.Close()
@@ -62,20 +63,25 @@ Public Class frmPOSReport_CRViewerX2
                     cmd = New SqlCommand(Sql)
                     cmd.Connection = con
                     Dim rs As SqlDataReader = cmd.ExecuteReader
-                    ' If no account is both default and active, nothing is exported or sent, and
-                    ' no message appears.
-                    If rs.Read Then
-                        ' If the viewer has no report source, this throws and the catch below
-                        ' shows the error.
-                        CrystalReportViewer1.ReportSource.ExportToDisk(ExportFormatType.PortableDocFormat, pdfFile)
-                        ' Column 0, the account user name, is passed twice. The stored password
-                        ' goes through Decrypt first.
-                        SendMail1(rs.GetValue(0), Me.txtEmailID.Text, "Please find the attachment below", pdfFile, "POS Report", rs.GetValue(2), rs.GetValue(3), rs.GetValue(0), Decrypt(rs.GetValue(1)))
-                        If rs IsNot Nothing Then
-                            rs.Close()
+                    Try
+                        ' If no account is both default and active, nothing is exported or sent, and
+                        ' no message appears.
+                        If rs.Read Then
+                            ' If the viewer has no report source, this throws and the catch below
+                            ' shows the error.
+                            CrystalReportViewer1.ReportSource.ExportToDisk(ExportFormatType.PortableDocFormat, pdfFile)
+                            ' Column 0, the account user name, is passed twice. The stored password
+                            ' goes through Decrypt first.
+                            SendMail1(rs.GetValue(0), Me.txtEmailID.Text, "Please find the attachment below", pdfFile, "POS Report", rs.GetValue(2), rs.GetValue(3), rs.GetValue(0), Decrypt(rs.GetValue(1)))
+                            If rs IsNot Nothing Then
+                                rs.Close()
+                            End If
+                            MessageBox.Show("Successfully sent", "Mail", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End If
-                        MessageBox.Show("Successfully sent", "Mail", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    End If
+                    Finally
+                        rs.Close()
+                        con.Close()
+                    End Try
                 End If
 
             End If
@@ -119,8 +125,11 @@ Public Class frmPOSReport_CRViewerX2
                 If rdr IsNot Nothing Then
                     rdr.Close()
                 End If
+                con.Close()
                 Exit Sub
             End If
+            rdr.Close()
+            con.Close()
             Dim Query As String = "SELECT * from Company"
             con = New SqlConnection(cs)
             con.Open()
@@ -337,6 +346,7 @@ Public Class frmPOSReport_CRViewerX2
             daSalesByitem.Fill(dtSalesByitem)
             daSalesByPaymode.Fill(dtSalesByPaymode)
             daSalesByTill.Fill(dtSalesByTill)
+            cmdCashiered.Connection.Close()
 
 
             ' The tables have no names, so the DataSet names them Table1 to Table7 in the order
