@@ -81,6 +81,8 @@ Partial Public Class frmQuotation
             Else
                 Timer3.Stop()
             End If
+            If Not rdr Is Nothing Then rdr.Close()
+            If con.State = ConnectionState.Open Then con.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -325,6 +327,8 @@ Partial Public Class frmQuotation
             objRpt.SetDataSource(ds)
             frmReport.CrystalReportViewer1.ReportSource = objRpt
             frmReport.ShowDialog()
+            objRpt.Close()
+            objRpt.Dispose()
             con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
