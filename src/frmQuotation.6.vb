@@ -65,6 +65,8 @@ Partial Public Class frmQuotation
                 If rdr IsNot Nothing Then rdr.Close()
                 Exit Sub
             End If
+            rdr.Close()
+            con.Close()
 
             con = New SqlConnection(cs)
             con.Open()
@@ -152,6 +154,8 @@ Partial Public Class frmQuotation
             btnPrint.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 
@@ -201,6 +205,8 @@ Partial Public Class frmQuotation
                 If rdr IsNot Nothing Then rdr.Close()
                 Exit Sub
             End If
+            rdr.Close()
+            con.Close()
 
             Auto()
 
@@ -214,7 +220,7 @@ Partial Public Class frmQuotation
 
             ' Customer ID and round-off are placed into the SQL text as Val results, so they are
             ' always numbers (0 when not numeric). The status always starts as 'Confirmed'.
-            sql = "insert into Quotation(Inv_ID, InvoiceNo, InvoiceDate,UserID, CurrencyCode, ExchangeRate, GrandTotal,TaxType,DiscPer,DiscAmt,CustID,BillNote,CName,CCN,RoundOff,Status) Values (@d1,@d2,@d3,@d4,@d6,@d7,@d8,@d11,@d13,@d14," & Val(Me.txtCustID.Text) & ",@d15,@d16,@d17," & Val(Me.txtRoundOff.Text) & ",'Confirmed')"
+            sql = "insert into Quotation(Inv_ID, InvoiceNo, InvoiceDate,UserID, CurrencyCode, ExchangeRate, GrandTotal,TaxType,DiscPer,DiscAmt,CustID,BillNote,CName,CCN,RoundOff,Status) Values (@d1,@d2,@d3,@d4,@d6,@d7,@d8,@d11,@d13,@d14," & Val(Me.txtCustID.Text) & ",@d15,@d16,@d17," & Val(Me.txtRoundOff.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ",'Confirmed')"
             cmd = New SqlCommand(sql)
             cmd.Parameters.AddWithValue("@d1", Val(Me.txtInvID.Text))
             cmd.Parameters.AddWithValue("@d2", Me.lblInvoiceNo.Text)
@@ -280,6 +286,8 @@ Partial Public Class frmQuotation
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 
@@ -323,6 +331,8 @@ Partial Public Class frmQuotation
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If con IsNot Nothing Then con.Close()
         End Try
 
     End Sub
