@@ -42,6 +42,7 @@ Public Class frmSetDeliveryNote
             MessageBox.Show("Successfully updated", "Record", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Catch ex As Exception
+            If con IsNot Nothing Then con.Close()
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
