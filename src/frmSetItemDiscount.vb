@@ -36,12 +36,16 @@ Public Class frmSetItemDiscount
                                 MessageBox.Show(Me, "You are not allowed to give a discount...", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 dr.Cells(8).Value = 0
                                 txtDiscount.Text = ""
+                                rdr.Close()
+                                con.Close()
                                 Exit Sub
                             Else
                                 If Val(dr.Cells(8).Value) > Val(rdr.GetValue(0)) Then
                                     MessageBox.Show(Me, "You are not allowed to give a max discount " & Val(rdr.GetValue(0)).ToString("F") & " %", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                     dr.Cells(8).Value = 0
                                     txtDiscount.Text = ""
+                                    rdr.Close()
+                                    con.Close()
                                     Exit Sub
                                 End If
                             End If
@@ -50,16 +54,16 @@ Public Class frmSetItemDiscount
                     End If
                     frmPOS.txtBarcode.Focus()
                     Dim rowindex As Integer = frmPOS.DataGridView1.CurrentCell.RowIndex
-                    If frmPOS.txtColoredCustomerDisplay.Text = "Yes" Then
+                    If frmPOS.txtColoredCustomerDisplay.Text = "Yes" AndAlso Screen.AllScreens.Length > 1 Then
                         frmSecondaryDisplay.DataGridView1.Rows.RemoveAt(rowindex)
                     End If
-                    If frmPOS.txtColoredCustomerDisplay.Text = "Yes" Then
+                    If frmPOS.txtColoredCustomerDisplay.Text = "Yes" AndAlso Screen.AllScreens.Length > 1 Then
                         Dim secondScreen = Screen.AllScreens(1)
                         frmSecondaryDisplay.StartPosition = FormStartPosition.Manual
                         frmSecondaryDisplay.Location = secondScreen.Bounds.Location + New Point(100, 100)
-                        frmSecondaryDisplay.DataGridView1.Rows.Add(New Object() {dr.Cells(2).Value.ToString(), Val(dr.Cells(4).Value), Val(dr.Cells(13).Value)})
+                        frmSecondaryDisplay.DataGridView1.Rows.Insert(rowindex, New Object() {dr.Cells(2).Value.ToString(), Val(dr.Cells(4).Value), Val(dr.Cells(13).Value)})
                         frmSecondaryDisplay.lblTotal.Text = Val(frmPOS.lblGrandTotal.Text).ToString("F")
-                        frmSecondaryDisplay.DataGridView1.CurrentCell = frmSecondaryDisplay.DataGridView1.Rows(frmSecondaryDisplay.DataGridView1.Rows.Count - 1).Cells(0)
+                        frmSecondaryDisplay.DataGridView1.CurrentCell = frmSecondaryDisplay.DataGridView1.Rows(rowindex).Cells(0)
                         frmSecondaryDisplay.Show()
                     End If
 
@@ -97,12 +101,16 @@ Public Class frmSetItemDiscount
                                 MessageBox.Show(Me, "You are not allowed to give a discount...", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 dr.Cells(8).Value = 0
                                 txtDiscount.Text = ""
+                                rdr.Close()
+                                con.Close()
                                 Exit Sub
                             Else
                                 If Val(dr.Cells(8).Value) > Val(rdr.GetValue(0)) Then
                                     MessageBox.Show(Me, "You are not allowed to give a max discount " & Val(rdr.GetValue(0)).ToString("F") & " %", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                     dr.Cells(8).Value = 0
                                     txtDiscount.Text = ""
+                                    rdr.Close()
+                                    con.Close()
                                     Exit Sub
                                 End If
                             End If
@@ -111,16 +119,16 @@ Public Class frmSetItemDiscount
                     End If
                     frmPOS1.txtBarcode.Focus()
                     Dim rowindex As Integer = frmPOS1.DataGridView1.CurrentCell.RowIndex
-                    If frmPOS1.txtColoredCustomerDisplay.Text = "Yes" Then
+                    If frmPOS1.txtColoredCustomerDisplay.Text = "Yes" AndAlso Screen.AllScreens.Length > 1 Then
                         frmSecondaryDisplay.DataGridView1.Rows.RemoveAt(rowindex)
                     End If
-                    If frmPOS1.txtColoredCustomerDisplay.Text = "Yes" Then
+                    If frmPOS1.txtColoredCustomerDisplay.Text = "Yes" AndAlso Screen.AllScreens.Length > 1 Then
                         Dim secondScreen = Screen.AllScreens(1)
                         frmSecondaryDisplay.StartPosition = FormStartPosition.Manual
                         frmSecondaryDisplay.Location = secondScreen.Bounds.Location + New Point(100, 100)
-                        frmSecondaryDisplay.DataGridView1.Rows.Add(New Object() {dr.Cells(2).Value.ToString(), Val(dr.Cells(4).Value), Val(dr.Cells(13).Value)})
+                        frmSecondaryDisplay.DataGridView1.Rows.Insert(rowindex, New Object() {dr.Cells(2).Value.ToString(), Val(dr.Cells(4).Value), Val(dr.Cells(13).Value)})
                         frmSecondaryDisplay.lblTotal.Text = Val(frmPOS1.lblGrandTotal.Text).ToString("F")
-                        frmSecondaryDisplay.DataGridView1.CurrentCell = frmSecondaryDisplay.DataGridView1.Rows(frmSecondaryDisplay.DataGridView1.Rows.Count - 1).Cells(0)
+                        frmSecondaryDisplay.DataGridView1.CurrentCell = frmSecondaryDisplay.DataGridView1.Rows(rowindex).Cells(0)
                         frmSecondaryDisplay.Show()
                     End If
                     frmPOS1.Clear()
@@ -168,16 +176,20 @@ Public Class frmSetItemDiscount
                                 textAfterKeyPress.Substring(selectionStart + selectionLength)
 
             ' Check if the integer text exceeds 16 characters
-            Dim integerPart As Integer
-            If Integer.TryParse(textAfterKeyPress, integerPart) AndAlso textAfterKeyPress.Length > 16 Then
+            Dim integerPart As Long
+            If Long.TryParse(textAfterKeyPress, integerPart) AndAlso textAfterKeyPress.Length > 16 Then
                 e.Handled = True ' Prevent adding more digits to the integer part
                 Exit Sub
             End If
 
             ' Check if the decimal part exceeds 2 digits
+            If textAfterKeyPress.IndexOf("."c) <> textAfterKeyPress.LastIndexOf("."c) Then
+                e.Handled = True ' Prevent a second period
+                Exit Sub
+            End If
             Dim decimalValue As Double
-            If Double.TryParse(textAfterKeyPress, decimalValue) AndAlso textAfterKeyPress.IndexOf("."c) < textAfterKeyPress.Length - 3 Then
-                e.Handled = False ' Allow adding more digits
+            If Double.TryParse(textAfterKeyPress, decimalValue) AndAlso textAfterKeyPress.IndexOf("."c) >= 0 AndAlso textAfterKeyPress.IndexOf("."c) < textAfterKeyPress.Length - 3 Then
+                e.Handled = True ' Prevent adding more decimal digits
                 Exit Sub
             End If
         Else
