@@ -572,6 +572,9 @@ Public Class frmUserRights
             If rdr.Read Then
                 LoadData()
             Else : AddForms()
+                btnUpdate.Enabled = False
+                btnDelete.Enabled = False
+                btnSave.Enabled = True
             End If
 
             If con.State = ConnectionState.Open Then
@@ -629,6 +632,7 @@ Public Class frmUserRights
             If rdr.Read Then
                 MessageBox.Show("Record Already Exists", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 If rdr IsNot Nothing Then rdr.Close()
+                con.Close()
                 Exit Sub
             End If
             con.Close()
@@ -652,6 +656,7 @@ Public Class frmUserRights
                     cmd.Parameters.AddWithValue("@d6", cmbUserID.Text)
                     cmd.ExecuteNonQuery()
                     cmd.Parameters.Clear()
+                    con.Close()
                 End If
             Next
             con.Close()
