@@ -88,6 +88,7 @@ Public Class AccountingReportTests
         Db.Fresh()
         Dialogs.Reset()
         Db.Exec("insert into Registration(UserID,UserType,Password,Name) values ('u1','User',@p0,'User One')", Encrypt("x"))
+        Db.Exec("insert into Registration(UserID,UserType,Password,Name) values ('u2','User',@p0,'User Two')", Encrypt("x"))
         OpenFromMenu(Forms.frmMainMenu.btnUserRights)
         Dim f As frmUserRights = Forms.frmUserRights
         f.cmbUserID.SelectedItem = "u1"
@@ -110,6 +111,11 @@ Public Class AccountingReportTests
 
         f.cmbUserID.SelectedItem = "u1"
         Assert.False(f.btnSave.Enabled)
+        ' A user without rights, picked next, gets Save back instead of Update.
+        f.cmbUserID.SelectedItem = "u2"
+        Assert.True(f.btnSave.Enabled)
+        Assert.False(f.btnUpdate.Enabled)
+        f.cmbUserID.SelectedItem = "u1"
         f.dgw.Rows(10).Cells(1).Value = False
         f.btnUpdate.PerformClick()
         Assert.Equal("Successfully Updated", Dialogs.LastMessage())

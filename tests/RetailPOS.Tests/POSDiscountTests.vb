@@ -38,4 +38,39 @@ Public Class POSDiscountTests
             Forms.frmPOS = Nothing
         End Try
     End Sub
+
+    ' The customer display set on with one monitor: the rate and discount dialogs still reprice.
+    <Fact>
+    Public Sub CustomerDisplayOnWithOneMonitorStillRepricesTheLine()
+        Db.Fresh()
+        Dialogs.Reset()
+        Dim pos = Forms.frmPOS
+        pos.Show()
+        Try
+            pos.lblUID.Text = "admin"
+            pos.txtColoredCustomerDisplay.Text = "Yes"
+            pos.DataGridView1.Rows.Add(1, "P1", "Cola", "111", 2, "", "", 50, 0, 0, 15, 0, "", 0, 30, 0, "", "", "", "")
+            pos.DataGridView1.Rows(0).Selected = True
+
+            Dim rate = Forms.frmEnterRate
+            rate.Show()
+            rate.lblSet.Text = "POS"
+            rate.txtRate.Text = "40"
+            rate.btnOkay.PerformClick()
+            Assert.Equal("92.00", pos.lblGrandTotal.Text)
+
+            Dim dlg = Forms.frmSetItemDiscount
+            dlg.Show()
+            dlg.lblSet.Text = "POS"
+            dlg.cmbDiscountType.SelectedIndex = 0
+            dlg.txtDiscount.Text = "8"
+            dlg.btnOkay.PerformClick()
+            Assert.Equal("84.64", pos.lblGrandTotal.Text)
+            Assert.Empty(Dialogs.Messages)
+        Finally
+            Forms.frmEnterRate = Nothing
+            Forms.frmSetItemDiscount = Nothing
+            Forms.frmPOS = Nothing
+        End Try
+    End Sub
 End Class

@@ -319,6 +319,26 @@ Public Class QuotationTests
     End Sub
 
     <Fact>
+    Public Sub SaveOnAMachineWithDecimalCommasKeepsTheRoundOff()
+        Seed()
+        Dim q = Open("admin")
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Scan(q, "111")
+            Dialogs.Handle(Of frmCustomersList)(Sub(f) f.btnOK.PerformClick())
+            q.btnSelectCustomer.PerformClick()
+            q.txtRoundOff.Text = "0.5"
+            ReportShown()
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            q.btnSave.PerformClick()
+            Assert.Equal(0.5, CDbl(Db.Scalar("select RoundOff from Quotation")))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            q.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SaveWithoutCustomerIsRefused()
         Seed()
         Dim q = Open("admin")
