@@ -19,6 +19,8 @@ Public Class frmSetItemDiscount
                         dr.Cells(8).Value = Val(txtDiscount.Text)
                     Else
                         dr.Cells(9).Value = Val(txtDiscount.Text)
+                        ' The amount as a percentage of the line, as Compute works it out, so that the limit below holds for it too.
+                        dr.Cells(8).Value = Math.Round(Val(dr.Cells(9).Value) * 100 / Math.Round(Val(dr.Cells("Qty").Value) * Val(dr.Cells("SalesRate").Value), 2), 4)
                     End If
                     If frmPOS.lblUID.Text = "admin" Or frmPOS.lblUID.Text = "Admin" Or frmPOS.lblUID.Text = "ADMIN" Then
 
@@ -35,6 +37,7 @@ Public Class frmSetItemDiscount
                             If rdr.Read() = False Then
                                 MessageBox.Show(Me, "You are not allowed to give a discount...", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 dr.Cells(8).Value = 0
+                                dr.Cells(9).Value = 0
                                 txtDiscount.Text = ""
                                 rdr.Close()
                                 con.Close()
@@ -43,6 +46,7 @@ Public Class frmSetItemDiscount
                                 If Val(dr.Cells(8).Value) > Val(rdr.GetValue(0)) Then
                                     MessageBox.Show(Me, "You are not allowed to give a max discount " & Val(rdr.GetValue(0)).ToString("F") & " %", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                     dr.Cells(8).Value = 0
+                                    dr.Cells(9).Value = 0
                                     txtDiscount.Text = ""
                                     rdr.Close()
                                     con.Close()
@@ -83,6 +87,8 @@ Public Class frmSetItemDiscount
                         dr.Cells(8).Value = Val(txtDiscount.Text)
                     Else
                         dr.Cells(9).Value = Val(txtDiscount.Text)
+                        ' The amount as a percentage of the line, as Compute works it out, so that the limit below holds for it too.
+                        dr.Cells(8).Value = Math.Round(Val(dr.Cells(9).Value) * 100 / Math.Round(Val(dr.Cells("Qty").Value) * Val(dr.Cells("SalesRate").Value), 2), 4)
                     End If
 
                     If frmPOS1.lblUID.Text = "admin" Or frmPOS1.lblUID.Text = "Admin" Or frmPOS1.lblUID.Text = "ADMIN" Then
@@ -100,6 +106,7 @@ Public Class frmSetItemDiscount
                             If rdr.Read() = False Then
                                 MessageBox.Show(Me, "You are not allowed to give a discount...", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 dr.Cells(8).Value = 0
+                                dr.Cells(9).Value = 0
                                 txtDiscount.Text = ""
                                 rdr.Close()
                                 con.Close()
@@ -108,6 +115,7 @@ Public Class frmSetItemDiscount
                                 If Val(dr.Cells(8).Value) > Val(rdr.GetValue(0)) Then
                                     MessageBox.Show(Me, "You are not allowed to give a max discount " & Val(rdr.GetValue(0)).ToString("F") & " %", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                     dr.Cells(8).Value = 0
+                                    dr.Cells(9).Value = 0
                                     txtDiscount.Text = ""
                                     rdr.Close()
                                     con.Close()

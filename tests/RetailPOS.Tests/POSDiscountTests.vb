@@ -73,4 +73,37 @@ Public Class POSDiscountTests
             Forms.frmPOS = Nothing
         End Try
     End Sub
+
+    ' A clerk allowed 10% gives an amount discount on either till: 20 on a line of 100 is refused, 5 is given.
+    <Fact>
+    Public Sub ClerkAmountDiscountAboveTheAllowedPercentIsRefusedOnBothTills()
+        Db.Fresh()
+        Dialogs.Reset()
+        Db.Exec("insert into DiscountSetting(UserID,MaxDiscPerAllowed) values ('clerk',10)")
+        For Each till As String In {"POS", "POS1"}
+            Dim pos As frmPOS = If(till = "POS", Forms.frmPOS, Forms.frmPOS1)
+            pos.Show()
+            Try
+                pos.lblUID.Text = "clerk"
+                pos.DataGridView1.Rows.Add(1, "P1", "Cola", "111", 2, "", "", 50, 0, 0, 15, 0, "", 0, 30, 0, "", "", "", "")
+                pos.DataGridView1.Rows(0).Selected = True
+                For Each amount In {"20", "5"}
+                    Dim dlg = Forms.frmSetItemDiscount
+                    dlg.Show()
+                    dlg.lblSet.Text = till
+                    dlg.cmbDiscountType.SelectedIndex = 1
+                    dlg.txtDiscount.Text = amount
+                    dlg.btnOkay.PerformClick()
+                    dlg.Close()
+                Next
+                Assert.Equal({"You are not allowed to give a max discount 10.00 %"}, Dialogs.Messages)
+                Assert.Equal(5.0, pos.DataGridView1.Rows(0).Cells("DiscountPer").Value)
+                Assert.Equal("109.25", pos.lblGrandTotal.Text)
+                Dialogs.Messages.Clear()
+            Finally
+                Forms.frmSetItemDiscount = Nothing
+                pos.Close()
+            End Try
+        Next
+    End Sub
 End Class
