@@ -47,9 +47,8 @@ Partial Public Class frmQuotation
             Exit Sub
         End If
 
-        ' These statements share no transaction. If a step fails partway, the earlier steps stay
-        ' applied. For example, the header may already be updated and the old lines deleted before
-        ' a failing line insert.
+        ' The header update, the delete and the inserts share one transaction. If a step fails
+        ' partway, closing the connection before Commit rolls the earlier steps back.
         Try
             con = New SqlConnection(cs)
             con.Open()
@@ -70,6 +69,7 @@ Partial Public Class frmQuotation
 
             con = New SqlConnection(cs)
             con.Open()
+            Dim trans As SqlTransaction = con.BeginTransaction()
 
             sql = "Update Quotation set GrandTotal=@d1,DiscPer=@d2,DiscAmt=@d3,BillNote=@d4,RoundOff=@d5 where Inv_ID=@d6"
             cmd = New SqlCommand(sql)
@@ -80,31 +80,25 @@ Partial Public Class frmQuotation
             cmd.Parameters.AddWithValue("@d4", Me.txtBillNote.Text)
             cmd.Parameters.AddWithValue("@d5", Val(Me.txtRoundOff.Text))
             cmd.Connection = con
+            cmd.Transaction = trans
             ' A CommandTimeout of 0 lets the command run with no time limit.
             cmd.CommandTimeout = 0
             cmd.ExecuteNonQuery()
-            con.Close()
 
-
-            con = New SqlConnection(cs)
-            con.Open()
             ' All existing line items are removed and then the whole grid is written again, so
             ' rows the user deleted disappear. Dropping this delete would duplicate every kept
             ' line.
             sql = "Delete from Quotation_Join where InvoiceID=" & Val(Me.txtInvID.Text) & ""
             cmd = New SqlCommand(sql)
             cmd.Connection = con
+            cmd.Transaction = trans
             cmd.CommandTimeout = 0
             cmd.ExecuteNonQuery()
-            con.Close()
-            SqlConnection.ClearAllPools()
-
-            con = New SqlConnection(cs)
-            con.Open()
 
             sql2 = "insert into Quotation_Join( InvoiceID, ProductID, Barcode,Qty, MfgDate, ExpiryDate, SalesRate, DiscountPer, Discount, VATPer, VAT, TotalAmount,PurchaseRate,Margin,SN,FreeQty) VALUES (@d16 ,@d1,@d2,@d3,@d4,@d5,@d6,@d7,@d8,@d9,@d10,@d11,@d12,@d13,@d14,@d15)"
             cmd = New SqlCommand(sql2)
             cmd.Connection = con
+            cmd.Transaction = trans
             cmd.Prepare()
             For Each dr As DataGridViewRow In DataGridView1.Rows
                 ' The grid's placeholder row for new input is skipped. Its empty cells would make
@@ -139,6 +133,7 @@ Partial Public Class frmQuotation
                 End If
 
             Next
+            trans.Commit()
 
 
             'adding to log
@@ -216,6 +211,9 @@ Partial Public Class frmQuotation
 
             con = New SqlConnection(cs)
             con.Open()
+            ' The header and its lines share one transaction: if a line fails, closing the
+            ' connection before Commit takes the header back out as well.
+            Dim trans As SqlTransaction = con.BeginTransaction()
 
 
             ' Customer ID and round-off are placed into the SQL text as Val results, so they are
@@ -237,18 +235,15 @@ Partial Public Class frmQuotation
             cmd.Parameters.AddWithValue("@d16", Me.txtCName.Text)
             cmd.Parameters.AddWithValue("@d17", Me.txtCNN.Text)
             cmd.Connection = con
+            cmd.Transaction = trans
             cmd.CommandTimeout = 0
             cmd.ExecuteNonQuery()
-            con.Close()
-
-            SqlConnection.ClearAllPools()
-            con = New SqlConnection(cs)
-            con.Open()
 
             sql1 = "insert into Quotation_Join( InvoiceID, ProductID, Barcode,Qty, MfgDate, ExpiryDate, SalesRate, DiscountPer, Discount, VATPer, VAT, TotalAmount,PurchaseRate,Margin,SN,FreeQty) VALUES (@d16 ,@d1,@d2,@d3,@d4,@d5,@d6,@d7,@d8,@d9,@d10,@d11,@d12,@d13,@d14,@d15)"
 
             cmd = New SqlCommand(sql1)
             cmd.Connection = con
+            cmd.Transaction = trans
             cmd.Prepare()
             For Each dr As DataGridViewRow In DataGridView1.Rows
                 If dr.IsNewRow = False Then
@@ -275,6 +270,7 @@ Partial Public Class frmQuotation
                 End If
 
             Next
+            trans.Commit()
 
             LogDetail = "added the new quotation having quotation no. '" & Me.lblInvoiceNo.Text & "'"
             LogFunc(lblUID.Text, LogDetail)

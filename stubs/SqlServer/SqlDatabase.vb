@@ -43,6 +43,17 @@ Friend Class SqlDatabase
         End SyncLock
     End Sub
 
+    ''' <summary>A session's transaction: the database is its own until it ends, and other sessions wait.</summary>
+    Public Sub BeginTransaction()
+        Threading.Monitor.Enter(Conn)
+        Exec("BEGIN")
+    End Sub
+
+    Public Sub EndTransaction(commit As Boolean)
+        Exec(If(commit, "COMMIT", "ROLLBACK"))
+        Threading.Monitor.Exit(Conn)
+    End Sub
+
     Private Sub Exec(sql As String)
         Using cmd As New SqliteCommand(sql, Conn)
             cmd.ExecuteNonQuery()

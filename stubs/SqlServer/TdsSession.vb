@@ -1,11 +1,14 @@
 ' Stand-in for SQL Server (for the RetailPOS program's tests and local runs).
 ' TdsSession: one client connection speaking TDS 7.4: PRELOGIN (no encryption), LOGIN7 (any login accepted),
-' SQLBatch, RPC (sp_executesql, sp_prepare, sp_prepexec, sp_execute, sp_unprepare) and ATTENTION.
+' SQLBatch, RPC (sp_executesql, sp_prepare, sp_prepexec, sp_execute, sp_unprepare), ATTENTION and the
+' TransactionManager requests that begin, commit and roll back a local transaction.
 Friend Class TdsSession
     Private ReadOnly Client As TcpClient, Net As NetworkStream, Database As SqlDatabase
     Private PacketSize As Integer = 4096
     Private Shared ReadOnly Prepared As New Dictionary(Of Integer, String())   ' handle -> statement, declarations
     Private Shared LastHandle As Integer
+    Private Shared LastTransaction As Long
+    Private Transaction As Byte()   ' descriptor of the open transaction, or Nothing
     Private Shared ReadOnly Day0 As New DateTime(1900, 1, 1)
     Private Shared ReadOnly ProcNames As String() = {"sp_executesql", "sp_prepare", "sp_execute", "sp_prepexec", "sp_prepexecrpc", "sp_unprepare"}
 
@@ -31,6 +34,7 @@ Friend Class TdsSession
                         WriteResults(t, Database.Run(Encoding.Unicode.GetString(data, skip, data.Length - skip), Nothing), &HFD, True)
                     Case 3 : Rpc(data, t)
                     Case 6 : t.Done(&HFD, &H20, 0, 0)   ' ATTENTION acknowledged
+                    Case 14 : TransactionRequest(data, t)
                     Case Else
                         t.ErrorToken("TDS message type " & type & " is not supported by the SQL Server stand-in.")
                         t.Done(&HFD, 2, 0, 0)
@@ -41,8 +45,28 @@ Friend Class TdsSession
             Console.Error.WriteLine("SQL Server stand-in: " & ex.ToString())
         Catch
         Finally
+            If Transaction IsNot Nothing Then Database.EndTransaction(False)
             Client.Close()
         End Try
+    End Sub
+
+    ' After ALL_HEADERS: 5 TM_BEGIN_XACT, 7 TM_COMMIT_XACT or 8 TM_ROLLBACK_XACT.
+    Private Sub TransactionRequest(d As Byte(), t As TokenWriter)
+        Dim request = BitConverter.ToUInt16(d, BitConverter.ToInt32(d, 0))
+        If request = 5 AndAlso Transaction Is Nothing Then
+            Database.BeginTransaction()
+            Transaction = BitConverter.GetBytes(Threading.Interlocked.Increment(LastTransaction))
+            t.EnvChange(8, Transaction, New Byte() {})
+        ElseIf (request = 7 OrElse request = 8) AndAlso Transaction IsNot Nothing Then
+            Database.EndTransaction(request = 7)
+            t.EnvChange(If(request = 7, 9, 10), New Byte() {}, Transaction)
+            Transaction = Nothing
+        Else
+            t.ErrorToken("Transaction request " & request & " is not supported by the SQL Server stand-in.")
+            t.Done(&HFD, 2, 0, 0)
+            Return
+        End If
+        t.Done(&HFD, 0, 0, 0)
     End Sub
 
     Private Function ReadMessage(ByRef type As Integer, ByRef status As Integer) As Byte()

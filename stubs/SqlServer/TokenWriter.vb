@@ -22,6 +22,12 @@ Friend Class TokenWriter
         W.Write(CByte(type)) : BVarChar(newValue) : BVarChar(oldValue)
     End Sub
 
+    ''' <summary>ENVCHANGE with binary values (8 begin, 9 commit, 10 rollback of a transaction, with its descriptor).</summary>
+    Public Sub EnvChange(type As Integer, newValue As Byte(), oldValue As Byte())
+        W.Write(CByte(&HE3)) : W.Write(CUShort(3 + newValue.Length + oldValue.Length))
+        W.Write(CByte(type)) : W.Write(CByte(newValue.Length)) : W.Write(newValue) : W.Write(CByte(oldValue.Length)) : W.Write(oldValue)
+    End Sub
+
     Public Sub SqlCollation()
         W.Write(CByte(&HE3)) : W.Write(CUShort(8)) : W.Write(CByte(7)) : W.Write(CByte(5)) : W.Write(Collation) : W.Write(CByte(0))
     End Sub

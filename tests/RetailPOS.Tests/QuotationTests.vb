@@ -339,13 +339,20 @@ Public Class QuotationTests
     End Sub
 
     <Fact>
-    Public Sub SaveWithoutCustomerIsRefused()
+    Public Sub SaveWithoutCustomerIsRefusedAndAFailedLineLeavesNoHeader()
         Seed()
         Dim q = Open("admin")
         Try
             Scan(q, "111")
             q.btnSave.PerformClick()
             Assert.Equal("Please select customer.", Dialogs.LastMessage())
+            Assert.Equal(0, CInt(Db.Scalar("select count(*) from Quotation")))
+            ' A line that can't be written (an empty cell) takes the header back out.
+            Dialogs.Handle(Of frmCustomersList)(Sub(f) f.btnOK.PerformClick())
+            q.btnSelectCustomer.PerformClick()
+            q.DataGridView1.Rows(0).Cells(5).Value = Nothing
+            q.btnSave.PerformClick()
+            Assert.Equal("Object reference not set to an instance of an object", Dialogs.LastMessage())
             Assert.Equal(0, CInt(Db.Scalar("select count(*) from Quotation")))
         Finally
             q.Close()
@@ -374,6 +381,13 @@ Public Class QuotationTests
             Assert.Equal("Banana", q.DataGridView1.Rows(0).Cells(2).Value)
             Assert.Equal("23.00", q.lblGrandTotal.Text)
             Scan(q, "111")
+            ' A line that can't be written (an empty cell) leaves the stored quotation as it was.
+            q.DataGridView1.Rows(1).Cells(5).Value = Nothing
+            q.btnUpdate.PerformClick()
+            Assert.Equal("Object reference not set to an instance of an object", Dialogs.LastMessage())
+            Assert.Equal(23.0, CDbl(Db.Scalar("select GrandTotal from Quotation where Inv_ID=5")))
+            Assert.Equal(1, CInt(Db.Scalar("select count(*) from Quotation_Join where InvoiceID=5")))
+            q.DataGridView1.Rows(1).Cells(5).Value = ""
             q.btnUpdate.PerformClick()
             Assert.Equal("Successfully updated", Dialogs.LastMessage())
             Assert.Equal(34.5, CDbl(Db.Scalar("select GrandTotal from Quotation where Inv_ID=5")))
