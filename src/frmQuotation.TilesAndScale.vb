@@ -92,6 +92,16 @@ Partial Public Class frmQuotation
         Try
             Dim btn As CButtonLib.CButton = CType(sender, CButtonLib.CButton)
             Dim catname As String = btn.Text.Trim()
+            ' The tiles shown before are disposed with their images, which hold their files open,
+            ' and dropped from the lists that keep them.
+            For Each c As Control In flpItems_BV.Controls.Cast(Of Control).ToList()
+                c.Dispose()
+            Next
+            For Each b As Button In UserButtonsX
+                If b.BackgroundImage IsNot Nothing Then b.BackgroundImage.Dispose()
+            Next
+            UserButtonsX.Clear()
+            UserButtons.RemoveAll(Function(b) b.IsDisposed)
             If txtMIS.Text = "Yes" Then
                 Cursor.Current = Cursors.WaitCursor
                 Timer1x.Enabled = True
@@ -280,6 +290,7 @@ Partial Public Class frmQuotation
                 txtPurchaseRate.Text = rdr.GetValue(10).ToString
                 ' The margin is reset to 0 for button picks before Compute runs.
                 txtMarginPer.Text = 0
+                con.Close()
                 Compute()
                 AddDataToGrid()
             End If
@@ -329,17 +340,22 @@ Partial Public Class frmQuotation
     End Sub
 
     ''' <summary>
-    ''' This runs on the serial port's thread, not the UI thread. Turning off
-    ''' CheckForIllegalCrossThreadCalls lets the text boxes below be written from here without
-    ''' Invoke.
+    ''' This is raised on the serial port's thread, not the UI thread. It hands itself to the UI
+    ''' thread, where the text boxes, the grid and the shared connection fields below are used.
     ''' </summary>
     Private Sub com2_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles com2.DataReceived
+        If InvokeRequired Then
+            BeginInvoke(New SerialDataReceivedEventHandler(AddressOf com2_DataReceived), sender, e)
+            Exit Sub
+        End If
         BCode = ""
         System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
-        ' Incoming text is appended to RichTextBox1, and every line in it is scanned again on each
-        ' event. Lines already handled are seen again until the box is cleared.
+        ' Incoming text is appended to RichTextBox1. Each whole line is handled once, and an
+        ' unfinished last line stays in the box until the rest of it arrives.
         RichTextBox1.Text += com2.ReadExisting()
-        For Each line As String In RichTextBox1.Lines
+        Dim lines As String() = RichTextBox1.Text.Split({vbCrLf, vbCr, vbLf}, StringSplitOptions.None)
+        RichTextBox1.Text = lines(lines.Length - 1)
+        For Each line As String In lines.Take(lines.Length - 1)
             If line.Contains("S11") Then
                 ' The weight is read from the fifth character on and divided by 1000 into a
                 ' quantity with three decimals. For example "S11 1250" gives 1250, then 1.25. Val
@@ -372,10 +388,12 @@ Partial Public Class frmQuotation
                     txtExpiryDate.Text = rdr.GetValue(8).ToString
                     txtPurchaseRate.Text = rdr.GetValue(10).ToString
                     txtMarginPer.Text = rdr.GetValue(11).ToString
+                    con.Close()
                     Compute()
                     txtBarcode.Text = line.Substring(3)
                     AddDataToGrid()
                 End If
+                con.Close()
             End If
         Next
     End Sub

@@ -75,11 +75,16 @@ Public Class QuotationTests
             Assert.Equal("Banana", q.DataGridView1.Rows(2).Cells(2).Value)
             Assert.Equal(23.0, Cell(q, 2, 13))
             ' The Fruit category tile, then the Apple tile, adds one more Apple to its line.
-            q.flpItemsCategory.Controls.Cast(Of Button).Single(Function(b) b.Text = "Fruit").PerformClick()
-            q.flpItems_BV.Controls.Cast(Of Button).Single(Function(b) b.Text = "Apple").PerformClick()
+            Dim fruit = q.flpItemsCategory.Controls.Cast(Of Button).Single(Function(b) b.Text = "Fruit")
+            fruit.PerformClick()
+            Dim apple = q.flpItems_BV.Controls.Cast(Of Button).Single(Function(b) b.Text = "Apple")
+            apple.PerformClick()
             Assert.Equal(3, q.DataGridView1.Rows.Count)
             Assert.Equal(2.0, Cell(q, 0, 4))
             Assert.Equal("60.38", q.lblGrandTotal.Text)
+            ' The category shown again replaces its tiles and disposes the old ones.
+            fruit.PerformClick()
+            Assert.True(apple.IsDisposed)
             Dim shown As Boolean
             Dialogs.Handle(Of frmCustomDialog19)(Sub(f)
                                                      shown = True

@@ -53,7 +53,7 @@ Public Class WeighingScaleTests
             Db.Exec("insert into Product(PID,ProductCode,ProductName,VATCommodity,SalesUnit,MarginPer) values (7,'P7','Apples','VAT 15','Kg',0)")
             Db.Exec("insert into Temp_Stock_Company(ProductID,Barcode,PurchaseRate,SalesRate,ManufacturingDate,ExpiryDate,Qty) values (7,'6291041500213',2,4,'','',100)")
 
-            Dim weighed, scanned As Boolean, qty As String = Nothing, failure As Exception = Nothing
+            Dim weighed, scanned As Boolean, qty As String = Nothing, qty2 As String = Nothing, failure As Exception = Nothing
             Dim rows As New List(Of Object())
             Dialogs.Handle(Of frmQuotation)(
                 Sub(f)
@@ -75,6 +75,19 @@ Public Class WeighingScaleTests
                                 scale.SendBarcode("6291041500213")
                                 scanned = WaitFor(Function() com2.BytesToRead >= 18, 5000)
                                 raise()
+                                ' A weight that comes in two pieces, the first ending at its tag: each whole
+                                ' line is handled once, so the product is not added again.
+                                scale.Weight = 2000
+                                Using device As New FileStream(dir & "/scale", FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
+                                    device.Write(Text.Encoding.ASCII.GetBytes("S11"), 0, 3)
+                                    device.Flush()
+                                    WaitFor(Function() com2.BytesToRead >= 3, 5000)
+                                    raise()
+                                    device.Write(Text.Encoding.ASCII.GetBytes(" 2000" & vbCrLf), 0, 7)
+                                End Using
+                                WaitFor(Function() com2.BytesToRead >= 7, 5000)
+                                raise()
+                                qty2 = f.txtQtyX.Text
                                 For Each r As DataGridViewRow In f.DataGridView1.Rows
                                     rows.Add({r.Cells(2).Value, r.Cells(4).Value})
                                 Next
@@ -99,6 +112,7 @@ Public Class WeighingScaleTests
             Assert.Single(rows)
             Assert.Equal("Apples", rows(0)(0))
             Assert.Equal(1.25, Val(rows(0)(1)))
+            Assert.Equal("2", qty2)
         Finally
             work.Dispose()
             Forms.frmQuotation.Dispose()
