@@ -205,10 +205,9 @@ Public Class frmCreditNoteEInvoice
                 Dim test = New ApiRequestLogic(Mode.developer)
                 Dim callComplianceCSIDAPIResponse = New ComplianceCsrResponse()
                 Dim InvoiceReportingRequest = New InvoiceReportingRequest()
-                ' The OTP goes through Val, so only its leading numeric part is sent. Val skips
-                ' blanks, so "123 456" is sent as "123456". The empty string argument is passed
-                ' through as it stands.
-                callComplianceCSIDAPIResponse = test.GetComplianceCSIDAPI(CStr(Val(txtOTP.Text)), "", Directory.GetCurrentDirectory())
+                ' The OTP is sent as typed, less outer blanks, so a leading zero stays. The empty
+                ' string argument is passed through as it stands.
+                callComplianceCSIDAPIResponse = test.GetComplianceCSIDAPI(txtOTP.Text.Trim(), "", Directory.GetCurrentDirectory())
                 ' An empty ErrorMessage is treated as success. The token and secret from this
                 ' response are used for the submission call below.
                 If String.IsNullOrEmpty(callComplianceCSIDAPIResponse.ErrorMessage) Then
@@ -354,7 +353,7 @@ Public Class frmCreditNoteEInvoice
                 Dim test = New ApiRequestLogic(Mode.developer)
                 Dim callComplianceCSIDAPIResponse = New ComplianceCsrResponse()
                 Dim InvoiceReportingRequest = New InvoiceReportingRequest()
-                callComplianceCSIDAPIResponse = test.GetComplianceCSIDAPI(CStr(Val(txtOTP.Text)), "", Directory.GetCurrentDirectory())
+                callComplianceCSIDAPIResponse = test.GetComplianceCSIDAPI(txtOTP.Text.Trim(), "", Directory.GetCurrentDirectory())
                 If String.IsNullOrEmpty(callComplianceCSIDAPIResponse.ErrorMessage) Then
                     InvoiceReportingRequest.invoice = result.EncodedInvoice
                     InvoiceReportingRequest.invoiceHash = result.InvoiceHash

@@ -191,9 +191,8 @@ Public Class frmSalesEInvoiceX1
                             Dim objcompCsidResponse As New ZatcaIntegrationSDK.HelperContracts.ComplianceCsrResponse
                             Dim objinvRequest As ZatcaIntegrationSDK.HelperContracts.InvoiceReportingRequest = New ZatcaIntegrationSDK.HelperContracts.InvoiceReportingRequest
 
-                            ' Val keeps only the leading number of the OTP box: "123456" is sent
-                            ' as "123456", "0123" as "123", and "12a" as "12".
-                            objcompCsidResponse = requestLogic.GetComplianceCSIDAPI(CStr(Val(txtOTP.Text)), "", Directory.GetCurrentDirectory)
+                            ' The OTP is sent as typed, less outer blanks, so "0123" stays "0123".
+                            objcompCsidResponse = requestLogic.GetComplianceCSIDAPI(txtOTP.Text.Trim(), "", Directory.GetCurrentDirectory)
                             If String.IsNullOrEmpty(objcompCsidResponse.ErrorMessage) Then
                                 objinvRequest.invoice = objResult.EncodedInvoice
                                 objinvRequest.invoiceHash = objResult.InvoiceHash
